@@ -1,0 +1,424 @@
+Partial Public Class Form11
+    Inherits System.Windows.Forms.Form
+
+#Region " Windows 窗体设计器生成的代码 "
+
+    Protected Overloads Overrides Sub Dispose(ByVal disposing As Boolean)
+        MyBase.Dispose(disposing)
+    End Sub
+    Friend WithEvents MainMenu1 As System.Windows.Forms.MainMenu
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
+    Friend WithEvents MenuItem1 As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuItem2 As System.Windows.Forms.MenuItem
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents Label16 As System.Windows.Forms.Label
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents Label18 As System.Windows.Forms.Label
+    Friend WithEvents Label17 As System.Windows.Forms.Label
+    Friend WithEvents Label19 As System.Windows.Forms.Label
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents TextBox3 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox4 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox5 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox6 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox7 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox18 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox19 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox8 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox9 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox11 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox10 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox12 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox14 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox13 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox16 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox15 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox17 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox2 As System.Windows.Forms.TextBox
+    Friend WithEvents MenuItem4 As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuItem6 As System.Windows.Forms.MenuItem
+    Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
+    Friend WithEvents MenuItem3 As System.Windows.Forms.MenuItem
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    Private Sub InitializeComponent()
+        Dim resources As System.Resources.ResourceManager = New System.Resources.ResourceManager(GetType(Form11))
+        Me.MainMenu1 = New System.Windows.Forms.MainMenu
+        Me.MenuItem1 = New System.Windows.Forms.MenuItem
+        Me.MenuItem2 = New System.Windows.Forms.MenuItem
+        Me.MenuItem4 = New System.Windows.Forms.MenuItem
+        Me.MenuItem6 = New System.Windows.Forms.MenuItem
+        Me.MenuItem3 = New System.Windows.Forms.MenuItem
+        Me.Label1 = New System.Windows.Forms.Label
+        Me.Label2 = New System.Windows.Forms.Label
+        Me.TextBox1 = New System.Windows.Forms.TextBox
+        Me.TextBox3 = New System.Windows.Forms.TextBox
+        Me.Label4 = New System.Windows.Forms.Label
+        Me.TextBox4 = New System.Windows.Forms.TextBox
+        Me.Label5 = New System.Windows.Forms.Label
+        Me.TextBox5 = New System.Windows.Forms.TextBox
+        Me.Label6 = New System.Windows.Forms.Label
+        Me.Label8 = New System.Windows.Forms.Label
+        Me.TextBox6 = New System.Windows.Forms.TextBox
+        Me.Label7 = New System.Windows.Forms.Label
+        Me.TextBox7 = New System.Windows.Forms.TextBox
+        Me.Label9 = New System.Windows.Forms.Label
+        Me.TextBox18 = New System.Windows.Forms.TextBox
+        Me.TextBox19 = New System.Windows.Forms.TextBox
+        Me.Label10 = New System.Windows.Forms.Label
+        Me.TextBox8 = New System.Windows.Forms.TextBox
+        Me.TextBox9 = New System.Windows.Forms.TextBox
+        Me.Label11 = New System.Windows.Forms.Label
+        Me.TextBox11 = New System.Windows.Forms.TextBox
+        Me.Label13 = New System.Windows.Forms.Label
+        Me.TextBox10 = New System.Windows.Forms.TextBox
+        Me.Label12 = New System.Windows.Forms.Label
+        Me.TextBox12 = New System.Windows.Forms.TextBox
+        Me.Label14 = New System.Windows.Forms.Label
+        Me.TextBox14 = New System.Windows.Forms.TextBox
+        Me.Label16 = New System.Windows.Forms.Label
+        Me.TextBox13 = New System.Windows.Forms.TextBox
+        Me.Label15 = New System.Windows.Forms.Label
+        Me.TextBox16 = New System.Windows.Forms.TextBox
+        Me.Label18 = New System.Windows.Forms.Label
+        Me.TextBox15 = New System.Windows.Forms.TextBox
+        Me.Label17 = New System.Windows.Forms.Label
+        Me.TextBox17 = New System.Windows.Forms.TextBox
+        Me.Label19 = New System.Windows.Forms.Label
+        Me.TextBox2 = New System.Windows.Forms.TextBox
+        Me.Label3 = New System.Windows.Forms.Label
+        Me.PictureBox1 = New System.Windows.Forms.PictureBox
+        '
+        'MainMenu1
+        '
+        Me.MainMenu1.MenuItems.Add(Me.MenuItem1)
+        Me.MainMenu1.MenuItems.Add(Me.MenuItem2)
+        Me.MainMenu1.MenuItems.Add(Me.MenuItem4)
+        Me.MainMenu1.MenuItems.Add(Me.MenuItem3)
+        '
+        'MenuItem1
+        '
+        Me.MenuItem1.Text = "计算"
+        '
+        'MenuItem2
+        '
+        Me.MenuItem2.Text = "清空"
+        '
+        'MenuItem4
+        '
+        Me.MenuItem4.MenuItems.Add(Me.MenuItem6)
+        Me.MenuItem4.Text = "帮助"
+        '
+        'MenuItem6
+        '
+        Me.MenuItem6.Text = "帮助"
+        '
+        'MenuItem3
+        '
+        Me.MenuItem3.Text = "退出"
+        '
+        'Label1
+        '
+        Me.Label1.Font = New System.Drawing.Font("宋体", 8.25!, System.Drawing.FontStyle.Regular)
+        Me.Label1.Location = New System.Drawing.Point(8, 4)
+        Me.Label1.Size = New System.Drawing.Size(36, 16)
+        Me.Label1.Text = "输入:"
+        '
+        'Label2
+        '
+        Me.Label2.Location = New System.Drawing.Point(36, 4)
+        Me.Label2.Size = New System.Drawing.Size(24, 16)
+        Me.Label2.Text = "Li:"
+        '
+        'TextBox1
+        '
+        Me.TextBox1.Location = New System.Drawing.Point(60, 4)
+        Me.TextBox1.Size = New System.Drawing.Size(56, 21)
+        Me.TextBox1.Text = ""
+        '
+        'TextBox3
+        '
+        Me.TextBox3.Location = New System.Drawing.Point(60, 28)
+        Me.TextBox3.Size = New System.Drawing.Size(56, 21)
+        Me.TextBox3.Text = ""
+        '
+        'Label4
+        '
+        Me.Label4.Location = New System.Drawing.Point(8, 32)
+        Me.Label4.Size = New System.Drawing.Size(56, 16)
+        Me.Label4.Text = "偏角Pja:"
+        '
+        'TextBox4
+        '
+        Me.TextBox4.Location = New System.Drawing.Point(176, 28)
+        Me.TextBox4.Size = New System.Drawing.Size(56, 21)
+        Me.TextBox4.Text = ""
+        '
+        'Label5
+        '
+        Me.Label5.Location = New System.Drawing.Point(130, 32)
+        Me.Label5.Size = New System.Drawing.Size(44, 16)
+        Me.Label5.Text = "半径R:"
+        '
+        'TextBox5
+        '
+        Me.TextBox5.Location = New System.Drawing.Point(60, 52)
+        Me.TextBox5.Size = New System.Drawing.Size(56, 21)
+        Me.TextBox5.Text = ""
+        '
+        'Label6
+        '
+        Me.Label6.Location = New System.Drawing.Point(30, 56)
+        Me.Label6.Size = New System.Drawing.Size(32, 16)
+        Me.Label6.Text = "Ls1:"
+        '
+        'Label8
+        '
+        Me.Label8.Font = New System.Drawing.Font("宋体", 8.25!, System.Drawing.FontStyle.Regular)
+        Me.Label8.Location = New System.Drawing.Point(8, 88)
+        Me.Label8.Size = New System.Drawing.Size(36, 16)
+        Me.Label8.Text = "输出:"
+        '
+        'TextBox6
+        '
+        Me.TextBox6.Location = New System.Drawing.Point(176, 52)
+        Me.TextBox6.Size = New System.Drawing.Size(56, 21)
+        Me.TextBox6.Text = ""
+        '
+        'Label7
+        '
+        Me.Label7.Location = New System.Drawing.Point(142, 56)
+        Me.Label7.Size = New System.Drawing.Size(32, 16)
+        Me.Label7.Text = "Ls2:"
+        '
+        'TextBox7
+        '
+        Me.TextBox7.Location = New System.Drawing.Point(64, 84)
+        Me.TextBox7.Size = New System.Drawing.Size(56, 21)
+        Me.TextBox7.Text = ""
+        '
+        'Label9
+        '
+        Me.Label9.Location = New System.Drawing.Point(40, 88)
+        Me.Label9.Size = New System.Drawing.Size(28, 16)
+        Me.Label9.Text = "T1:"
+        '
+        'TextBox18
+        '
+        Me.TextBox18.Enabled = False
+        Me.TextBox18.Location = New System.Drawing.Point(4, 0)
+        Me.TextBox18.Multiline = True
+        Me.TextBox18.Size = New System.Drawing.Size(232, 76)
+        Me.TextBox18.Text = ""
+        '
+        'TextBox19
+        '
+        Me.TextBox19.Enabled = False
+        Me.TextBox19.Location = New System.Drawing.Point(4, 80)
+        Me.TextBox19.Multiline = True
+        Me.TextBox19.Size = New System.Drawing.Size(232, 102)
+        Me.TextBox19.Text = ""
+        '
+        'Label10
+        '
+        Me.Label10.Location = New System.Drawing.Point(148, 88)
+        Me.Label10.Size = New System.Drawing.Size(24, 16)
+        Me.Label10.Text = "T2:"
+        '
+        'TextBox8
+        '
+        Me.TextBox8.Location = New System.Drawing.Point(176, 84)
+        Me.TextBox8.Size = New System.Drawing.Size(56, 21)
+        Me.TextBox8.Text = ""
+        '
+        'TextBox9
+        '
+        Me.TextBox9.Location = New System.Drawing.Point(24, 108)
+        Me.TextBox9.Size = New System.Drawing.Size(53, 21)
+        Me.TextBox9.Text = ""
+        '
+        'Label11
+        '
+        Me.Label11.Location = New System.Drawing.Point(8, 112)
+        Me.Label11.Size = New System.Drawing.Size(20, 16)
+        Me.Label11.Text = "E:"
+        '
+        'TextBox11
+        '
+        Me.TextBox11.Location = New System.Drawing.Point(180, 108)
+        Me.TextBox11.Size = New System.Drawing.Size(53, 21)
+        Me.TextBox11.Text = ""
+        '
+        'Label13
+        '
+        Me.Label13.Location = New System.Drawing.Point(160, 112)
+        Me.Label13.Size = New System.Drawing.Size(24, 16)
+        Me.Label13.Text = "ZH:"
+        '
+        'TextBox10
+        '
+        Me.TextBox10.Location = New System.Drawing.Point(104, 108)
+        Me.TextBox10.Size = New System.Drawing.Size(53, 21)
+        Me.TextBox10.Text = ""
+        '
+        'Label12
+        '
+        Me.Label12.Location = New System.Drawing.Point(84, 112)
+        Me.Label12.Size = New System.Drawing.Size(24, 16)
+        Me.Label12.Text = "L:"
+        '
+        'TextBox12
+        '
+        Me.TextBox12.Location = New System.Drawing.Point(24, 132)
+        Me.TextBox12.Size = New System.Drawing.Size(52, 21)
+        Me.TextBox12.Text = ""
+        '
+        'Label14
+        '
+        Me.Label14.Location = New System.Drawing.Point(6, 132)
+        Me.Label14.Size = New System.Drawing.Size(24, 16)
+        Me.Label14.Text = "HY:"
+        '
+        'TextBox14
+        '
+        Me.TextBox14.Location = New System.Drawing.Point(180, 132)
+        Me.TextBox14.Size = New System.Drawing.Size(53, 21)
+        Me.TextBox14.Text = ""
+        '
+        'Label16
+        '
+        Me.Label16.Location = New System.Drawing.Point(160, 132)
+        Me.Label16.Size = New System.Drawing.Size(24, 16)
+        Me.Label16.Text = "YH:"
+        '
+        'TextBox13
+        '
+        Me.TextBox13.Location = New System.Drawing.Point(104, 132)
+        Me.TextBox13.Size = New System.Drawing.Size(53, 21)
+        Me.TextBox13.Text = ""
+        '
+        'Label15
+        '
+        Me.Label15.Location = New System.Drawing.Point(84, 132)
+        Me.Label15.Size = New System.Drawing.Size(24, 16)
+        Me.Label15.Text = "QZ:"
+        '
+        'TextBox16
+        '
+        Me.TextBox16.Location = New System.Drawing.Point(104, 156)
+        Me.TextBox16.Size = New System.Drawing.Size(53, 21)
+        Me.TextBox16.Text = ""
+        '
+        'Label18
+        '
+        Me.Label18.Location = New System.Drawing.Point(79, 160)
+        Me.Label18.Size = New System.Drawing.Size(29, 16)
+        Me.Label18.Text = "切X:"
+        '
+        'TextBox15
+        '
+        Me.TextBox15.Location = New System.Drawing.Point(24, 156)
+        Me.TextBox15.Size = New System.Drawing.Size(52, 21)
+        Me.TextBox15.Text = ""
+        '
+        'Label17
+        '
+        Me.Label17.Location = New System.Drawing.Point(6, 160)
+        Me.Label17.Size = New System.Drawing.Size(23, 16)
+        Me.Label17.Text = "HZ:"
+        '
+        'TextBox17
+        '
+        Me.TextBox17.Location = New System.Drawing.Point(180, 156)
+        Me.TextBox17.Size = New System.Drawing.Size(53, 21)
+        Me.TextBox17.Text = ""
+        '
+        'Label19
+        '
+        Me.Label19.Location = New System.Drawing.Point(157, 160)
+        Me.Label19.Size = New System.Drawing.Size(32, 16)
+        Me.Label19.Text = "切Y:"
+        '
+        'TextBox2
+        '
+        Me.TextBox2.Location = New System.Drawing.Point(176, 4)
+        Me.TextBox2.Size = New System.Drawing.Size(56, 21)
+        Me.TextBox2.Text = ""
+        '
+        'Label3
+        '
+        Me.Label3.Location = New System.Drawing.Point(128, 8)
+        Me.Label3.Size = New System.Drawing.Size(48, 16)
+        Me.Label3.Text = "交点JD:"
+        '
+        'PictureBox1
+        '
+        Me.PictureBox1.Image = CType(resources.GetObject("PictureBox1.Image"), System.Drawing.Image)
+        Me.PictureBox1.Location = New System.Drawing.Point(0, 188)
+        Me.PictureBox1.Size = New System.Drawing.Size(244, 80)
+        '
+        'Form11
+        '
+        Me.Controls.Add(Me.PictureBox1)
+        Me.Controls.Add(Me.TextBox2)
+        Me.Controls.Add(Me.Label3)
+        Me.Controls.Add(Me.TextBox17)
+        Me.Controls.Add(Me.Label19)
+        Me.Controls.Add(Me.TextBox16)
+        Me.Controls.Add(Me.Label18)
+        Me.Controls.Add(Me.TextBox15)
+        Me.Controls.Add(Me.Label17)
+        Me.Controls.Add(Me.TextBox14)
+        Me.Controls.Add(Me.Label16)
+        Me.Controls.Add(Me.TextBox13)
+        Me.Controls.Add(Me.Label15)
+        Me.Controls.Add(Me.TextBox12)
+        Me.Controls.Add(Me.Label14)
+        Me.Controls.Add(Me.TextBox11)
+        Me.Controls.Add(Me.Label13)
+        Me.Controls.Add(Me.TextBox10)
+        Me.Controls.Add(Me.Label12)
+        Me.Controls.Add(Me.TextBox9)
+        Me.Controls.Add(Me.Label11)
+        Me.Controls.Add(Me.TextBox8)
+        Me.Controls.Add(Me.Label10)
+        Me.Controls.Add(Me.TextBox7)
+        Me.Controls.Add(Me.Label9)
+        Me.Controls.Add(Me.TextBox6)
+        Me.Controls.Add(Me.Label7)
+        Me.Controls.Add(Me.Label8)
+        Me.Controls.Add(Me.TextBox5)
+        Me.Controls.Add(Me.Label6)
+        Me.Controls.Add(Me.TextBox4)
+        Me.Controls.Add(Me.Label5)
+        Me.Controls.Add(Me.TextBox3)
+        Me.Controls.Add(Me.Label4)
+        Me.Controls.Add(Me.TextBox1)
+        Me.Controls.Add(Me.Label2)
+        Me.Controls.Add(Me.Label1)
+        Me.Controls.Add(Me.TextBox18)
+        Me.Controls.Add(Me.TextBox19)
+        Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
+        Me.Menu = Me.MainMenu1
+        Me.Text = "基本曲线"
+
+    End Sub
+
+
+#End Region
+
+End Class

@@ -1,0 +1,252 @@
+Imports System.Math
+Public Class Form11
+
+    Public Sub New()
+        MyBase.New()
+        InitializeComponent()
+    End Sub
+
+    Private Sub JS()
+
+
+        ' The first field that is not numeric stops the calculation, and the earlier results stay
+        ' on the form.
+        If IsNumeric(TextBox1.Text) = False Then
+            MsgBox("Li不是数值类型,请重新输入!", , "错误")
+            Exit Sub
+        End If
+        If IsNumeric(TextBox2.Text) = False Then
+            MsgBox("交点JD不是数值类型,请重新输入!", , "错误")
+            Exit Sub
+        End If
+        If IsNumeric(TextBox3.Text) = False Then
+            MsgBox("偏角Pja不是数值类型,请重新输入!", , "错误")
+            Exit Sub
+        End If
+        If IsNumeric(TextBox4.Text) = False Then
+            MsgBox("半径R不是数值类型,请重新输入!", , "错误")
+            Exit Sub
+        End If
+        If IsNumeric(TextBox5.Text) = False Then
+            MsgBox("ls1不是数值类型,请重新输入!", , "错误")
+            Exit Sub
+        End If
+        If IsNumeric(TextBox6.Text) = False Then
+            MsgBox("ls2不是数值类型,请重新输入!", , "错误")
+            Exit Sub
+        End If
+
+        Dim Li As Double
+        Dim PJ As Double
+        Dim D As Double
+        Dim M As Double
+        Dim PJS As Double
+        Dim MM As Double
+        Dim c As Double
+        Dim t1 As Double
+        Dim t2 As Double
+        Dim A As Double
+        Dim B As Double
+        Dim E As Double
+        Dim rou As Double
+        Dim k1 As Double
+        Dim k2 As Double
+        Dim ZHZH As Double
+        Dim islf As Double
+        Dim pai As Object
+        Dim jd As Double
+        Dim R As Double
+        Dim ls1 As Double
+        Dim ls2 As Double
+
+
+
+        Li = TextBox1.Text
+        jd = TextBox2.Text
+        PJ = TextBox3.Text
+        R = TextBox4.Text
+
+
+        ls1 = TextBox5.Text
+        ls2 = TextBox6.Text
+        pai = 3.141592653589793
+        ' Adding a tiny length keeps the Ls1 and Ls2 divisions in the spiral series finite when a
+        ' spiral length of 0 is entered.
+        ls1 = ls1 + 0.0000000001
+        ls2 = ls2 + 0.0000000001
+
+
+        islf = PJ / Abs(PJ)
+        ' From here on only the size of the angle is used, so left and right deflections give the
+        ' same results.
+        PJ = Abs(PJ)
+        D = Int(PJ)
+        ' The angle is entered as packed degrees, minutes and seconds (D.MMSS). For example,
+        ' 30.1530 gives D=30, M=15 and MM=30, which becomes 30.2583 degrees.
+        M = Int(mFRAC(PJ) * 100)
+        MM = (PJ - D - M / 100) * 10000
+        PJ = D + (M + MM / 60) / 60
+        PJ = PJ * pai / 180
+        ' These are the spiral shift and tangent extension. For example, ls=60 and R=300 give
+        ' k=0.5 and t=29.99.
+        k1 = ls1 ^ 2 / 24 / R
+        k2 = ls2 ^ 2 / 24 / R
+        t1 = ls1 / 2 - ls1 ^ 3 / 240 / R ^ 2
+        t2 = ls2 / 2 - ls2 ^ 3 / 240 / R ^ 2
+        ' ZHZH is T1 and rou is T2. Each one uses the opposite spiral's shift. A deflection of 0
+        ' divides by zero.
+        ZHZH = (R + k2 - (R + k1) * Cos(PJ)) / Sin(PJ) + t1
+        rou = (R + k1 - (R + k2) * Cos(PJ)) / Sin(PJ) + t2
+        ' A and B are the spiral angles in radians. The circular arc (PJ-A-B)*R stays positive
+        ' only while PJ > A+B.
+        A = ls1 / 2 / R
+        B = ls2 / 2 / R
+        c = ls1 + (PJ - A - B) * R + ls2
+        E = (R + k1 / 2 + k2 / 2) / Cos(PJ / 2) - R
+        Dim zh As Double
+        Dim HZ As Double
+        Dim yh As Double
+        Dim QZ As Double
+        Dim YZ As Double
+        ' HZ is ZH+Ls1 and is shown in the box labelled HY. YZ is shown in the box labelled HZ.
+        zh = jd - ZHZH
+        HZ = zh + ls1
+        QZ = zh + ls1 + (PJ - A - B) * R / 2
+        yh = zh + c - ls2
+        YZ = yh + ls2
+        Dim qxx As Double
+        Dim qx As Double
+        Dim qxy As Double
+        ' Up to QZ the station is measured from ZH on the entry tangent. Past QZ it is measured
+        ' back from the exit end on the exit tangent.
+        If Li <= QZ Then
+            qxx = Li - zh
+
+            If qxx <= ls1 Then
+                qx = qxx - qxx ^ 5 / 40 / R ^ 2 / ls1 / ls1 + qxx ^ 9 / 3456 / R ^ 4 / ls1 ^ 4
+                qxy = qxx ^ 3 / 6 / R / ls1 - qxx ^ 7 / 336 / R / R / R / ls1 ^ 3 + qxx ^ 11 / 42240 / R ^ 5 / ls1 ^ 5
+
+            Else
+                ' In the circular part the angle is the arc angle plus the spiral angle ls1/2R,
+                ' offset by t1 and k1.
+                qx = t1 + R * Sin((qxx - ls1) / R + ls1 / 2 / R)
+
+                qxy = k1 + R * (1 - Cos((qxx - ls1) / R + ls1 / 2 / R))
+
+            End If
+        Else
+            qxx = yh + ls2 - Li
+            If qxx <= ls2 Then
+                qx = qxx - qxx ^ 5 / 40 / R ^ 2 / ls2 / ls2 + qxx ^ 9 / 3456 / R ^ 4 / ls2 ^ 4
+                qxy = qxx ^ 3 / 6 / R / ls2 - qxx ^ 7 / 336 / R / R / R / ls2 ^ 3 + qxx ^ 11 / 42240 / R ^ 5 / ls2 ^ 5
+
+            Else
+                qx = t2 + R * Sin((qxx - ls2) / R + ls2 / 2 / R)
+
+                qxy = k2 + R * (1 - Cos((qxx - ls2) / R + ls2 / 2 / R))
+
+            End If
+        End If
+        TextBox7.Text = Format(ZHZH, ".000") '交点到ZH点的距离
+        TextBox8.Text = Format(rou, ".000")
+        TextBox9.Text = Format(E, ".000")   '外编距 
+        TextBox10.Text = Format(c, ".000")  '缓圆总长
+        TextBox11.Text = Format(zh, ".000") 'ZH点里程
+        TextBox12.Text = Format(HZ, ".000")
+        TextBox13.Text = Format(QZ, ".000") '曲中 
+        TextBox14.Text = Format(yh, ".000") '圆缓 
+        TextBox15.Text = Format(YZ, ".000")
+        TextBox16.Text = Format(qx, ".000") '切X 
+        TextBox17.Text = Format(qxy, ".000") '切Y 
+
+
+
+    End Sub
+
+
+    Function mFRAC(ByVal str1 As Double) As Double
+        ' It is only called with a non-negative value. For example, 30.1530 gives 0.1530.
+        mFRAC = Abs(str1) - Abs(Int(str1))      '得出小数部分。
+    End Function
+
+
+    Private Sub MenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem1.Click
+        Call JS()
+    End Sub
+
+    Private Sub MenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem2.Click
+        TextBox1.Text = ""
+        TextBox2.Text = ""
+        TextBox3.Text = ""
+        TextBox4.Text = ""
+        TextBox5.Text = ""
+        TextBox6.Text = ""
+        TextBox7.Text = ""
+        TextBox8.Text = ""
+        TextBox9.Text = ""
+        TextBox10.Text = ""
+        TextBox11.Text = ""
+        TextBox12.Text = ""
+        TextBox13.Text = ""
+        TextBox14.Text = ""
+        TextBox15.Text = ""
+        TextBox16.Text = ""
+        TextBox17.Text = ""
+        TextBox1.Focus()
+    End Sub
+
+    Private Sub MenuItem3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem3.Click
+        Me.Close()
+    End Sub
+
+    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        TextBox1.Focus()
+    End Sub
+
+    Private Sub MenuItem6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem6.Click
+        Dim aaa As New Form6
+        aaa.Show()
+    End Sub
+
+    Private Sub TextBox1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox1.TextChanged
+
+    End Sub
+
+    Private Sub Label2_ParentChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label2.ParentChanged
+
+    End Sub
+
+    Private Sub Label9_ParentChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label7.ParentChanged
+
+    End Sub
+
+    Private Sub TextBox16_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox18.TextChanged
+
+    End Sub
+
+    Private Sub Label3_ParentChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label4.ParentChanged
+
+    End Sub
+
+    Private Sub Label15_ParentChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label16.ParentChanged
+
+    End Sub
+
+    Private Sub TextBox2_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox2.TextChanged
+
+    End Sub
+
+    Private Sub TextBox10_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox10.TextChanged
+
+    End Sub
+
+    Private Sub TextBox6_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox6.TextChanged
+
+    End Sub
+
+    Private Sub TextBox14_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox14.TextChanged
+
+    End Sub
+
+
+End Class

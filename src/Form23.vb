@@ -1,0 +1,175 @@
+Public Class Form23
+    Inherits System.Windows.Forms.Form
+
+    Public Sub New()
+        MyBase.New()
+
+        'Windows Form Designer 支持的必需的调用。
+        InitializeComponent()
+    End Sub
+
+    Private mIndex As Integer
+
+    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        mIndex = 0
+    End Sub
+
+    Private Sub MenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem1.Click
+        ' The selected tab decides whether E or T is the given value.
+        Select Case TabControl1.SelectedIndex
+            Case 0
+                Call JS()
+            Case 1
+                Call JS1()
+        End Select
+    End Sub
+
+    ''' <summary>
+    ''' Only the current tab's fields are cleared.
+    ''' </summary>
+    Private Sub MenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem2.Click
+        Select Case TabControl1.SelectedIndex
+            Case 0
+                Me.TextBox1.Text = ""
+                Me.TextBox2.Text = ""
+                Me.TextBox3.Text = ""
+                Me.TextBox4.Text = ""
+                Me.TextBox5.Text = ""
+                Me.TextBox6.Text = ""
+                Me.TextBox7.Text = ""
+                Me.TextBox8.Text = ""
+                Me.TextBox1.Focus()
+            Case 1
+                Me.TextBox9.Text = ""
+                Me.TextBox10.Text = ""
+                Me.TextBox11.Text = ""
+                Me.TextBox12.Text = ""
+                Me.TextBox13.Text = ""
+                Me.TextBox14.Text = ""
+                Me.TextBox15.Text = ""
+                Me.TextBox16.Text = ""
+                Me.TextBox9.Focus()
+        End Select
+    End Sub
+
+    Private Sub JS()
+        If Not IsNumeric(TextBox1.Text) Then
+            MsgBox("偏角Pja 不是数值类型,请重新输入!", 0, "错误")
+        ElseIf Not IsNumeric(TextBox2.Text) Then
+            MsgBox("外距E 不是数值类型,请重新输入!", 0, "错误")
+        Else
+            Dim Du, LZZE, Fen, LY, LS, QXR, Miao As Double
+            Dim Pi As Object
+            Dim L1, R1, T As Double
+            L1 = TextBox1.Text     '凸
+            LZZE = TextBox2.Text
+            Pi = 3.141592653589793
+            ' Pja is typed as degrees.minutesseconds, e.g. 30.1530 gives Du 30, Fen 15, Miao 30,
+            ' so L1 = 30 + (15 + 30/60)/60 = 30.2583 degrees.
+            Du = Fix(L1)
+            Fen = Fix((L1 - Du) * 100)
+            Miao = (L1 - Du - Fen / 100) * 10000
+            L1 = Du + (Fen + Miao / 60) / 60
+            L1 = (L1 / 180) * Pi
+
+            ' With LS = R·α, E = (R + LS²/24R)/cos(α/2) − R reduces to R·((1 + α²/24)/cos(α/2) −
+            ' 1), so R is E over that factor. A zero deflection makes the factor zero and the
+            ' outputs not finite.
+            R1 = LZZE / (((1 + L1 ^ 2 / 24) / (Math.Cos(L1 / 2))) - 1)
+            ' LS is the whole deflection times R, so QXR below is always zero and LY is twice LS.
+            LS = R1 * L1
+            T = (R1 + LS * LS / 24 / R1) * Math.Tan(L1 / 2) + LS / 2 - LS ^ 3 / 240 / R1 ^ 2
+            ' E is recomputed from R1 and overwrites the input, so the shown value should match
+            ' the typed one up to rounding.
+            LZZE = (R1 + LS * LS / 24 / R1) / Math.Cos(L1 / 2) - R1
+            QXR = L1 * R1 - LS
+            LY = QXR + 2 * LS
+            ' ".000" gives three decimals and no leading zero, so 0.5 shows as .500.
+            TextBox3.Text = Format(R1, ".000") '半径
+            TextBox4.Text = Format(T, ".000") '切线长
+            TextBox5.Text = Format(LS, ".000") '缓和曲线长
+            TextBox6.Text = Format(LZZE, ".000") '外距
+            TextBox7.Text = Format(LY, ".000") '总长
+            TextBox8.Text = Format(QXR, ".000") '圆曲线长
+        End If
+
+
+    End Sub
+
+    Public Function mFRAC(ByVal str1 As Double) As Double
+        mFRAC = Math.Abs(str1) - Math.Abs(Int(str1))
+    End Function
+
+    Private Sub JS1()
+        If Not IsNumeric(TextBox9.Text) Then
+            MsgBox("偏角Pja 不是数值类型,请重新输入!", 0, "错误")
+        ElseIf Not IsNumeric(TextBox10.Text) Then
+            MsgBox("切线T 不是数值类型,请重新输入!", 0, "错误")
+        Else
+            Dim Du, LZZE, Fen, LY, LS, QXR, Miao As Double
+            Dim Pi As Object
+            Dim L1, R1, JPZ As Double
+            L1 = TextBox9.Text     '凸
+            JPZ = TextBox10.Text
+            Pi = 3.141592653589793
+            Du = Fix(L1)
+            Fen = Fix((L1 - Du) * 100)
+            Miao = (L1 - Du - Fen / 100) * 10000
+            L1 = Du + (Fen + Miao / 60) / 60
+            L1 = (L1 / 180) * Pi
+            ' With LS = R·α the tangent formula becomes R·((1 + α²/24)·tan(α/2) + α/2 − α³/240),
+            ' so R is T over that factor.
+            R1 = JPZ / ((1 + L1 ^ 2 / 24) * Math.Tan(L1 / 2) + L1 / 2 - L1 ^ 3 / 240)
+            LS = L1 * R1
+            ' T is recomputed from R1 and overwrites the input.
+            JPZ = (R1 + LS * LS / 24 / R1) * Math.Tan(L1 / 2) + LS / 2 - LS ^ 3 / 240 / R1 ^ 2
+            LZZE = (R1 + LS * LS / 24 / R1) / Math.Cos(L1 / 2) - R1
+            QXR = L1 * R1 - LS
+            LY = QXR + 2 * LS
+            TextBox11.Text = Format(R1, ".000") '半径
+            TextBox12.Text = Format(JPZ, ".000") '切线长
+            TextBox13.Text = Format(LS, ".000") '缓和曲线长
+            TextBox14.Text = Format(LZZE, ".000") '外距
+            TextBox15.Text = Format(LY, ".000") '总长
+            TextBox16.Text = Format(QXR, ".000") '圆曲线长
+        End If
+
+    End Sub
+
+    Private Sub MenuItem3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem3.Click
+        Me.Close()
+    End Sub
+
+    Private Sub MenuItem6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem6.Click
+        Dim fm32 As New Form32()
+        fm32.Show()
+    End Sub
+
+    Private Sub TextBox13_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+
+    End Sub
+
+    Private Sub Label6_ParentChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label6.ParentChanged
+
+    End Sub
+
+    Private Sub TextBox1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox1.TextChanged
+
+    End Sub
+
+    Private Sub Label11_ParentChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label11.ParentChanged
+
+    End Sub
+
+    Private Sub Label4_ParentChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label4.ParentChanged
+
+    End Sub
+
+    Private Sub TextBox9_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox9.TextChanged
+
+    End Sub
+
+    Private Sub TextBox11_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox11.TextChanged
+
+    End Sub
+End Class
