@@ -1,0 +1,10 @@
+Public Class Form7
+
+    Public Sub New()
+        InitializeComponent()
+    End Sub
+
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        Me.Close()
+    End Sub
+End Class
