@@ -111,7 +111,7 @@ Partial Class Form12
         '
         Me.Label1.Font = New System.Drawing.Font("宋体", 8.25!, System.Drawing.FontStyle.Regular)
         Me.Label1.Location = New System.Drawing.Point(8, 8)
-        Me.Label1.Size = New System.Drawing.Size(36, 12)
+        Me.Label1.Size = New System.Drawing.Size(36, 16)
         Me.Label1.Text = "输入:"
         '
         'Label2

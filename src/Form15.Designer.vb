@@ -1064,7 +1064,7 @@ Partial Class Form15
         'Label79
         '
         Me.Label79.Location = New System.Drawing.Point(82, 144)
-        Me.Label79.Size = New System.Drawing.Size(22, 12)
+        Me.Label79.Size = New System.Drawing.Size(22, 16)
         Me.Label79.Text = "Jdb:"
         '
         'TextBox76
@@ -1077,7 +1077,7 @@ Partial Class Form15
         'Label78
         '
         Me.Label78.Location = New System.Drawing.Point(8, 144)
-        Me.Label78.Size = New System.Drawing.Size(24, 12)
+        Me.Label78.Size = New System.Drawing.Size(24, 16)
         Me.Label78.Text = "YH:"
         '
         'TextBox75

@@ -277,7 +277,7 @@ Partial Public Class Form17
         '
         Me.Label16.Font = New System.Drawing.Font("宋体", 9.0!, System.Drawing.FontStyle.Regular)
         Me.Label16.Location = New System.Drawing.Point(148, 140)
-        Me.Label16.Size = New System.Drawing.Size(32, 12)
+        Me.Label16.Size = New System.Drawing.Size(32, 16)
         Me.Label16.Text = "YZD:"
         Me.Label16.TextAlign = System.Drawing.ContentAlignment.TopRight
         '
@@ -285,7 +285,7 @@ Partial Public Class Form17
         '
         Me.Label15.Font = New System.Drawing.Font("宋体", 9.0!, System.Drawing.FontStyle.Regular)
         Me.Label15.Location = New System.Drawing.Point(76, 140)
-        Me.Label15.Size = New System.Drawing.Size(32, 12)
+        Me.Label15.Size = New System.Drawing.Size(32, 16)
         Me.Label15.Text = "ZYD:"
         Me.Label15.TextAlign = System.Drawing.ContentAlignment.TopRight
         '
@@ -293,7 +293,7 @@ Partial Public Class Form17
         '
         Me.Label14.Font = New System.Drawing.Font("宋体", 9.0!, System.Drawing.FontStyle.Regular)
         Me.Label14.Location = New System.Drawing.Point(12, 140)
-        Me.Label14.Size = New System.Drawing.Size(20, 12)
+        Me.Label14.Size = New System.Drawing.Size(20, 16)
         Me.Label14.Text = "L:"
         Me.Label14.TextAlign = System.Drawing.ContentAlignment.TopRight
         '
@@ -301,7 +301,7 @@ Partial Public Class Form17
         '
         Me.Label13.Font = New System.Drawing.Font("宋体", 9.0!, System.Drawing.FontStyle.Regular)
         Me.Label13.Location = New System.Drawing.Point(156, 112)
-        Me.Label13.Size = New System.Drawing.Size(20, 12)
+        Me.Label13.Size = New System.Drawing.Size(20, 16)
         Me.Label13.Text = "E:"
         Me.Label13.TextAlign = System.Drawing.ContentAlignment.TopRight
         '
@@ -309,7 +309,7 @@ Partial Public Class Form17
         '
         Me.Label12.Font = New System.Drawing.Font("宋体", 9.0!, System.Drawing.FontStyle.Regular)
         Me.Label12.Location = New System.Drawing.Point(88, 112)
-        Me.Label12.Size = New System.Drawing.Size(20, 12)
+        Me.Label12.Size = New System.Drawing.Size(20, 16)
         Me.Label12.Text = "T:"
         Me.Label12.TextAlign = System.Drawing.ContentAlignment.TopRight
         '
@@ -317,7 +317,7 @@ Partial Public Class Form17
         '
         Me.Label11.Font = New System.Drawing.Font("宋体", 9.0!, System.Drawing.FontStyle.Regular)
         Me.Label11.Location = New System.Drawing.Point(8, 112)
-        Me.Label11.Size = New System.Drawing.Size(24, 12)
+        Me.Label11.Size = New System.Drawing.Size(24, 16)
         Me.Label11.Text = "YZ:"
         Me.Label11.TextAlign = System.Drawing.ContentAlignment.TopRight
         '
@@ -325,7 +325,7 @@ Partial Public Class Form17
         '
         Me.Label10.Font = New System.Drawing.Font("宋体", 9.0!, System.Drawing.FontStyle.Regular)
         Me.Label10.Location = New System.Drawing.Point(140, 88)
-        Me.Label10.Size = New System.Drawing.Size(24, 12)
+        Me.Label10.Size = New System.Drawing.Size(24, 16)
         Me.Label10.Text = "ZY:"
         Me.Label10.TextAlign = System.Drawing.ContentAlignment.TopRight
         '
@@ -333,7 +333,7 @@ Partial Public Class Form17
         '
         Me.Label9.Font = New System.Drawing.Font("宋体", 9.0!, System.Drawing.FontStyle.Regular)
         Me.Label9.Location = New System.Drawing.Point(52, 88)
-        Me.Label9.Size = New System.Drawing.Size(20, 12)
+        Me.Label9.Size = New System.Drawing.Size(20, 16)
         Me.Label9.Text = "X:"
         Me.Label9.TextAlign = System.Drawing.ContentAlignment.TopRight
         '
@@ -362,7 +362,7 @@ Partial Public Class Form17
         '
         Me.Label7.Font = New System.Drawing.Font("宋体", 9.0!, System.Drawing.FontStyle.Regular)
         Me.Label7.Location = New System.Drawing.Point(132, 56)
-        Me.Label7.Size = New System.Drawing.Size(28, 12)
+        Me.Label7.Size = New System.Drawing.Size(28, 16)
         Me.Label7.Text = "i2:"
         Me.Label7.TextAlign = System.Drawing.ContentAlignment.TopRight
         '
@@ -377,7 +377,7 @@ Partial Public Class Form17
         '
         Me.Label6.Font = New System.Drawing.Font("宋体", 9.0!, System.Drawing.FontStyle.Regular)
         Me.Label6.Location = New System.Drawing.Point(40, 52)
-        Me.Label6.Size = New System.Drawing.Size(28, 12)
+        Me.Label6.Size = New System.Drawing.Size(28, 16)
         Me.Label6.Text = "i1:"
         Me.Label6.TextAlign = System.Drawing.ContentAlignment.TopRight
         '
@@ -603,14 +603,14 @@ Partial Public Class Form17
         '
         Me.Label30.Font = New System.Drawing.Font("宋体", 9.0!, System.Drawing.FontStyle.Regular)
         Me.Label30.Location = New System.Drawing.Point(12, 100)
-        Me.Label30.Size = New System.Drawing.Size(44, 12)
+        Me.Label30.Size = New System.Drawing.Size(44, 16)
         Me.Label30.Text = "输出："
         '
         'Label26
         '
         Me.Label26.Font = New System.Drawing.Font("宋体", 9.0!, System.Drawing.FontStyle.Regular)
         Me.Label26.Location = New System.Drawing.Point(12, 4)
-        Me.Label26.Size = New System.Drawing.Size(44, 12)
+        Me.Label26.Size = New System.Drawing.Size(44, 16)
         Me.Label26.Text = "输入："
         '
         'Label29

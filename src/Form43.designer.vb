@@ -253,7 +253,7 @@ Partial Class Form43
         'Label1
         '
         Me.Label1.Location = New System.Drawing.Point(12, 4)
-        Me.Label1.Size = New System.Drawing.Size(40, 12)
+        Me.Label1.Size = New System.Drawing.Size(40, 16)
         Me.Label1.Text = "输入:"
         '
         'TextBox4
