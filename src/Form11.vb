@@ -166,7 +166,8 @@ Public Class Form11
 
     Function mFRAC(ByVal str1 As Double) As Double
         ' It is only called with a non-negative value. For example, 30.1530 gives 0.1530.
-        mFRAC = Abs(str1) - Abs(Int(str1))      '得出小数部分。
+        ' The 0.0000000001 keeps a whole-minute angle such as 30.15 (stored just below) at 15 minutes.
+        mFRAC = Abs(str1) - Abs(Int(str1)) + 0.0000000001      '得出小数部分。
     End Function
 
 

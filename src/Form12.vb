@@ -91,7 +91,8 @@ Public Class Form12
 
     End Sub
     Function mFRAC(ByVal str1 As Double) As Double '返回小数部分的函数。
-        Return Math.Abs(str1) - Math.Abs(Int(str1))
+        ' The 0.0000000001 keeps a whole-minute angle such as 30.15 (stored just below) at 15 minutes.
+        Return Math.Abs(str1) - Math.Abs(Int(str1)) + 0.0000000001
     End Function
     Private Sub MenuItem1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuItem1.Click
         Call JS()

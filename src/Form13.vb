@@ -115,7 +115,8 @@ Partial Public Class Form13
     ''' positive.
     ''' </summary>
     Function mFRAC(ByVal str1 As Double) As Double
-        mFRAC = System.Math.Abs(str1) - System.Math.Abs(Fix(str1))
+        ' The 0.0000000001 keeps a whole-minute angle such as 30.15 (stored just below) at 15 minutes.
+        mFRAC = System.Math.Abs(str1) - System.Math.Abs(Fix(str1)) + 0.0000000001
     End Function
 
     Private Sub MenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem1.Click

@@ -95,7 +95,8 @@ Public Class Form14
     Function mFRAC(ByVal str1 As Double) As Double
         ' Callers pass absolute values, so this is the fractional part, for example 12.3045 gives
         ' 0.3045.
-        Return Math.Abs(str1) - Math.Abs(Int(str1))
+        ' The 0.0000000001 keeps a whole-minute angle such as 30.15 (stored just below) at 15 minutes.
+        Return Math.Abs(str1) - Math.Abs(Int(str1)) + 0.0000000001
     End Function
 
     Private Sub MenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem1.Click

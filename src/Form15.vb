@@ -218,7 +218,8 @@ Public Class Form15
     ''' Returns the fractional part as a non-negative value, for example 30.1530 gives 0.1530.
     ''' </summary>
     Function mFRAC(ByVal str1 As Double) As Double
-        mFRAC = System.Math.Abs(str1) - Math.Abs(Int(str1))
+        ' The 0.0000000001 keeps a whole-minute angle such as 30.15 (stored just below) at 15 minutes.
+        mFRAC = System.Math.Abs(str1) - Math.Abs(Int(str1)) + 0.0000000001
 
     End Function
 

@@ -147,7 +147,8 @@ Public Class Form19
     ''' Int rounds toward minus infinity, so -12.3 gives -0.7. Callers pass only absolute values.
     ''' </summary>
     Function mFRAC(ByVal str1 As Double) As Double '求浮点副数函数
-        Return Math.Abs(str1) - Math.Abs(Int(str1))
+        ' The 0.0000000001 keeps a whole-minute angle such as 30.15 (stored just below) at 15 minutes.
+        Return Math.Abs(str1) - Math.Abs(Int(str1)) + 0.0000000001
     End Function
 
     Private Sub MenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem1.Click

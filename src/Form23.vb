@@ -65,9 +65,10 @@ Public Class Form23
             LZZE = TextBox2.Text
             Pi = 3.141592653589793
             ' Pja is typed as degrees.minutesseconds, e.g. 30.1530 gives Du 30, Fen 15, Miao 30,
-            ' so L1 = 30 + (15 + 30/60)/60 = 30.2583 degrees.
+            ' so L1 = 30 + (15 + 30/60)/60 = 30.2583 degrees. The 0.00000001 keeps a whole-minute
+            ' angle such as 30.15 (stored just below) at 15 minutes.
             Du = Fix(L1)
-            Fen = Fix((L1 - Du) * 100)
+            Fen = Fix((L1 - Du) * 100 + 0.00000001)
             Miao = (L1 - Du - Fen / 100) * 10000
             L1 = Du + (Fen + Miao / 60) / 60
             L1 = (L1 / 180) * Pi
@@ -113,7 +114,7 @@ Public Class Form23
             JPZ = TextBox10.Text
             Pi = 3.141592653589793
             Du = Fix(L1)
-            Fen = Fix((L1 - Du) * 100)
+            Fen = Fix((L1 - Du) * 100 + 0.00000001)
             Miao = (L1 - Du - Fen / 100) * 10000
             L1 = Du + (Fen + Miao / 60) / 60
             L1 = (L1 / 180) * Pi

@@ -165,7 +165,8 @@ Public Class Form24
     ''' gives 2.3 − 3 = −0.7.
     ''' </summary>
     Public Function mFRAC(ByVal str1 As Double) As Double
-        mFRAC = Math.Abs(str1) - Math.Abs(Int(str1))
+        ' The 0.0000000001 keeps a whole-minute angle such as 30.15 (stored just below) at 15 minutes.
+        mFRAC = Math.Abs(str1) - Math.Abs(Int(str1)) + 0.0000000001
     End Function
 
     ''' <summary>

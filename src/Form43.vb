@@ -127,7 +127,8 @@ Public Class Form43
         Dim d, m As Int16
         Dim s As Double
         d = Fix(DMS)
-        m = Fix(100 * (DMS - Fix(DMS)))
+        ' The 0.00000001 keeps a whole-minute angle such as 61.04 (stored just below) at 4 minutes.
+        m = Fix(100 * (DMS - Fix(DMS)) + 0.00000001)
         s = (DMS - d - m / 100) * 10000
         rad = (d + m / 60 + s / 3600) / 180 * 3.1415926
     End Sub
