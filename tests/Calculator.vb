@@ -87,4 +87,13 @@ Friend Module Calculator
         t.Stop()
         Return seen
     End Function
+
+    ''' <summary>
+    ''' Clicks the menu item and returns the one form that the click opened.
+    ''' </summary>
+    Friend Function Opened(ByVal item As MenuItem) As Form
+        Dim before = Application.OpenForms.Cast(Of Form)().ToList()
+        item.PerformClick()
+        Return Application.OpenForms.Cast(Of Form)().Single(Function(f) Not before.Contains(f))
+    End Function
 End Module

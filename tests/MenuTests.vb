@@ -2,15 +2,6 @@
 
 Public Class MenuTests
 
-    ''' <summary>
-    ''' Clicks the menu item and returns the one form that the click opened.
-    ''' </summary>
-    Friend Shared Function Opened(ByVal item As MenuItem) As Form
-        Dim before = Application.OpenForms.Cast(Of Form)().ToList()
-        item.PerformClick()
-        Return Application.OpenForms.Cast(Of Form)().Single(Function(f) Not before.Contains(f))
-    End Function
-
     <Fact>
     Public Sub MainMenuOpensEachCalculatorAndTheGeneralHelp()
         Dim main As New Form1
