@@ -35,7 +35,8 @@ Friend Module Calculator
     End Function
 
     ''' <summary>
-    ''' Each box shows its value to within the tolerance (by default the last of three decimals).
+    ''' Each box shows its value to within the tolerance (by default 0.002, two steps of the last of
+    ''' three decimals).
     ''' </summary>
     Friend Sub Shows(ByVal f As Form, ByVal expected As String, Optional ByVal tolerance As Double = 0.002)
         For Each p In Pairs(expected)
