@@ -66,13 +66,15 @@ Public Class Form24
                                     Pjb = Pjb * pi / 180
                                     H1 = 0
                                     ' This is the arc left on the first circle after half the
-                                    ' transition. If it is negative, X stays 0 and the X > 0 block
-                                    ' is skipped.
+                                    ' transition. If it is negative, the run stops at the message and
+                                    ' the Ls2 box stays disabled until Ls1 fits or the form is cleared.
                                     Yh1 = Ra * Pja - Ls1 / 2
                                     If Yh1 < 0 Then
                                         TextBox6.Enabled = False
                                         MsgBox("前缓和曲线过长,重新输入")
+                                        Exit Sub
                                     Else
+                                        TextBox6.Enabled = True
                                         ' LA is the shift of the first circle caused by the
                                         ' transition, and YY is the extra tangent length the
                                         ' transition adds.
@@ -94,6 +96,7 @@ Public Class Form24
                                             MsgBox("后缓和曲线太长,重新输入")
                                             TextBox6.Enabled = True
                                             TextBox5.Enabled = True
+                                            Exit Sub
                                         End If
                                     End If
                                     If X > 0 Then
@@ -229,6 +232,7 @@ Public Class Form24
         TextBox23.Text = ""
         TextBox22.Text = ""
         TextBox25.Text = ""
+        TextBox6.Enabled = True
         TextBox1.Focus()
     End Sub
 

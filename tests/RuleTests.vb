@@ -51,9 +51,16 @@ Public Class RuleTests
         Shows(Compute(f, 0, "1=2540"), "7=124.65", 0.005)
     End Sub
 
+    ' After Ls1 is refused, Ls2 can be typed again once Ls1 fits, and after 清空.
     <Fact>
     Public Sub EggShapedCurveRefusesSpiralsThatDoNotFit()
-        Assert.Contains("前缓和曲线过长", Message(Sub() Compute(New Form24, -1, "1=10 2=25.4012 3=253.6 4=100 5=100 6=70 18=2000")))
+        Dim f As New Form24
+        Assert.Contains("前缓和曲线过长", Message(Sub() Compute(f, -1, "1=10 2=25.4012 3=253.6 4=100 5=100 6=70 18=2000")))
+        Compute(f, -1, "1=30.1530 4=600 5=80")
+        Assert.True(Box(f, "6").Enabled)
+        Message(Sub() Compute(f, -1, "5=1000"))
+        f.Menu.MenuItems(1).PerformClick()
+        Assert.True(Box(f, "6").Enabled)
         ' AB 165 leaves almost no tangent for the second circle, too little for Ls2 70.
         Assert.Contains("后缓和曲线太长", Message(Sub() Compute(New Form24, -1, "1=30.1530 2=25.4012 3=165 4=600 5=80 6=70 18=2000")))
     End Sub
