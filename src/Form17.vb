@@ -139,7 +139,7 @@ Public Class Form17
 
     Public Function mFRAC(ByVal str1 As Double) As Double
         ' For example, 2.75 gives 0.75.
-        mFRAC = Math.Abs(str1) - Math.Abs(Int(str1))
+        mFRAC = Math.Abs(str1) - Math.Abs(Fix(str1))
     End Function
 
     Private Sub JS1()
