@@ -53,7 +53,6 @@ Public Class Form11
         Dim k2 As Double
         Dim ZHZH As Double
         Dim islf As Double
-        Dim pai As Object
         Dim jd As Double
         Dim R As Double
         Dim ls1 As Double
@@ -69,7 +68,6 @@ Public Class Form11
 
         ls1 = TextBox5.Text
         ls2 = TextBox6.Text
-        pai = 3.141592653589793
         ' Adding a tiny length keeps the Ls1 and Ls2 divisions in the spiral series finite when a
         ' spiral length of 0 is entered.
         ls1 = ls1 + 0.0000000001
@@ -86,7 +84,7 @@ Public Class Form11
         M = Int(mFRAC(PJ) * 100)
         MM = (PJ - D - M / 100) * 10000
         PJ = D + (M + MM / 60) / 60
-        PJ = PJ * pai / 180
+        PJ = PJ * PI / 180
         ' These are the spiral shift and tangent extension. For example, ls=60 and R=300 give
         ' k=0.5 and t=29.99.
         k1 = ls1 ^ 2 / 24 / R

@@ -35,16 +35,14 @@ Public Class Form12
 
 
         Dim f1, f2, f3 As Double
-        Dim Pi As Object
         '计算过程
-        Pi = 3.1415926535897931
         ' Pja is typed as D.MMSS, e.g. 30.1530 gives f1=30, f2=15, f3=30, so 30 + (15 + 30/60)/60
         ' = 30.2583 degrees before conversion to radians.
         f1 = Int(Pja)
         f2 = Int(mFRAC(Pja) * 100)
         f3 = (Pja - f1 - f2 / 100) * 10000
         Pja = f1 + (f2 + f3 / 60) / 60
-        Pja = (Pja * Pi) / (180)
+        Pja = (Pja * Math.PI) / (180)
 
         Dim Q1, Q2 As Double
         ' Takes the larger root of (sec(Pja/2)-1)R² - E·R + Ls²·sec(Pja/2)/24 = 0, from E = (R +

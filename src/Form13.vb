@@ -30,7 +30,6 @@ Partial Public Class Form13
         Dim i As Integer
         Dim r, s1, s2, p1, p2, q1, q2, Fai1, Fai2, Fai, Rr As Double
         Dim Jc, Lc1, Lc2, LC, tj, t1, t2, rr1, rr2 As Double
-        Dim Symbol As Object = 3.141592653589793
 
         Pja = TextBox1.Text
         T = TextBox2.Text
@@ -44,7 +43,7 @@ Partial Public Class Form13
         e1 = (Pja - a1 - c1 / 100) * 10000
         Pja = a1 + (c1 + e1 / 60) / 60
 
-        Pja = (Pja * Symbol) / 180
+        Pja = (Pja * Math.PI) / 180
 
         A = System.Math.Tan(Pja / 2)
         B = Ls / 2 - T

@@ -31,7 +31,6 @@ Public Class Form14
             MsgBox("交点jda不是数值类型,请重新输入!", 0, "错误") : Exit Sub
         End If
         Dim a, du, fen, miao, JD, Pja, Pjb, a1, a2, pai2, x03 As Double
-        Dim pai
         Dim x1, x01, x02 As Double
         Dim Ta, t1, t2, y01, y02, x, LY, GL, Q, L As Double
         Dim h1, fu1 As Double
@@ -40,7 +39,6 @@ Public Class Form14
         a = TextBox3.Text
         LY = TextBox4.Text
         JD = TextBox5.Text
-        pai = 3.1415926535897931
         LY += 0.00000000001
         ' Both angles must be nonzero: zero gives 0/0 here and a zero divisor in the Sin terms
         ' below.
@@ -52,14 +50,14 @@ Public Class Form14
         fen = Math.Floor(mFRAC(Pja) * 100)
         miao = (Pja - du - fen / 100) * 10000
         Pja = du + (fen + miao / 60) / 60
-        Pja = Pja * pai / 180
+        Pja = Pja * Math.PI / 180
         fu1 = Pjb / Math.Abs(Pjb)
         Pjb = Math.Abs(Pjb)
         du = Math.Floor(Pjb)
         fen = Math.Floor(mFRAC(Pjb) * 100)
         miao = (Pjb - du - fen / 100) * 10000
         Pjb = du + (fen + miao / 60) / 60
-        Pjb = Pjb * pai / 180
+        Pjb = Pjb * Math.PI / 180
         pai2 = Pja + Pjb
         a2 = (1 - Math.Cos(Pja)) / Math.Sin(Pja) + (1 - Math.Cos(Pjb)) / Math.Sin(Pjb)
         a1 = -a

@@ -140,9 +140,7 @@ Public Class Form15
         Ls = TextBox3.Text
         JD = TextBox4.Text
 
-        Dim PI As Object
 
-        PI = 3.141592653589793
 
         ' 将偏角转化为弧度
         Pja_D = System.Math.Floor(Pja)
@@ -152,7 +150,7 @@ Public Class Form15
         Pja_M = (Pja - Pja_D - Pja_F / 100) * 10000
         Pja = Pja_D + (Pja_F + Pja_M / 60) / 60
 
-        Pja = (Pja * PI) / 180
+        Pja = (Pja * Math.PI) / 180
 
         '求得半径R
 
@@ -248,21 +246,19 @@ Public Class Form15
         Dim Pja, T, Pja_D, Pja_F, Pja_M, R, Z1, Lh, Yh, Tt1, Tt2, L, C As Double
         Dim i As Integer
         Dim H1, H2, A1, B1, A2, B2, JDa, qZ1, E1 As Double
-        Dim PI As Object
 
         Pja = TextBox19.Text
         T = TextBox20.Text
         Z1 = TextBox21.Text
         JDa = TextBox22.Text
 
-        PI = 3.141592653589793
         '将偏角转化为弧度
         Pja_D = System.Math.Floor(Pja)
         Pja_F = System.Math.Floor(mFRAC(Pja) * 100)
         Pja_M = (Pja - Pja_D - Pja_F / 100) * 10000
         Pja = Pja_D + (Pja_F + Pja_M / 60) / 60
 
-        Pja = (Pja * PI) / 180
+        Pja = (Pja * Math.PI) / 180
 
         A1 = System.Math.Tan(Pja / 2)
         B1 = Z1 / 2 - T
@@ -352,7 +348,6 @@ Public Class Form15
 
         Dim Pja, Pja_D, Pja_F, Pja_M, JD, R, L, D, k As Double
         Dim X, JD1, JD2, A1, A2, B1, B2, x3, y3, Y1, Nx2, Ny2 As Double
-        Dim PI As Object
 
         X = TextBox37.Text
         JD = TextBox38.Text
@@ -360,7 +355,6 @@ Public Class Form15
         R = TextBox40.Text
         JD1 = TextBox41.Text
         JD2 = TextBox42.Text
-        PI = 3.141592653589793
 
         ' Adding this keeps JD1 and JD2 above zero. The spiral series below divide by them, so a
         ' curve with no transition would otherwise divide by zero.
@@ -376,7 +370,7 @@ Public Class Form15
         Pja_M = (Pja - Pja_D - Pja_F / 100) * 10000
         Pja = Pja_D + (Pja_F + Pja_M / 60) / 60
 
-        Pja = (Pja * PI) / 180
+        Pja = (Pja * Math.PI) / 180
         '求p1
         A1 = JD1 ^ 2 / 24 / R
         A2 = JD2 ^ 2 / 24 / R
@@ -475,7 +469,6 @@ Public Class Form15
 
         Dim Hy, Hy2, Tjb, Tbj, Zh, Yh, yTTa As Double
 
-        Dim PI As Object
         Dim D1, D2, D3, D4, D5 As Double
 
         ' The first box feeds Pjaa and the second feeds Pja. JDA receives the spacing ab and JDB
@@ -485,7 +478,6 @@ Public Class Form15
         JDA = TextBox63.Text
         ls = TextBox64.Text
         JDB = TextBox65.Text
-        PI = 3.141592653589793
 
         ls = ls + 0.00000000001
         D1 = Pjaa / Math.Abs(Pjaa)
@@ -496,7 +488,7 @@ Public Class Form15
 
         Pjaa = D2 + (D3 + D4 / 60) / 60
 
-        Pjaa = (Pjaa * PI) / 180
+        Pjaa = (Pjaa * Math.PI) / 180
 
 
         D5 = Pja / Math.Abs(Pja)
@@ -507,7 +499,7 @@ Public Class Form15
 
         Pja = D2 + (D3 + D4 / 60) / 60
 
-        Pja = (Pja * PI) / 180
+        Pja = (Pja * Math.PI) / 180
 
         Dim AB, F11, A12, Rab, Tbj1, Tjb1 As Double
         AB = Pjaa + Pja

@@ -1,8 +1,6 @@
 Public Class Form19
 
     Private Sub JS()
-        Dim pai As Object
-        pai = 3.141592653589793
         If IsNumeric(TextBox1.Text) = False Then '检查有效数值
             MsgBox("Pja不是数值类型,请重新输入!", , "错误")
 
@@ -77,7 +75,7 @@ Public Class Form19
             f1 = Int(mFRAC(pja) * 100)
             m1 = (pja - d1 - f1 / 100) * 10000
             pja = d1 + (f1 + m1 / 60) / 60
-            pja = pja * pai / 180 '转化为弧度
+            pja = pja * Math.PI / 180 '转化为弧度
 
             Rao2 = (pjb) / Math.Abs(pjb) '输入方向符号
             pjb = Math.Abs(pjb)
@@ -85,7 +83,7 @@ Public Class Form19
             f1 = Int(mFRAC(pjb) * 100)
             m1 = (pjb - d1 - f1 / 100) * 10000
             pjb = d1 + (f1 + m1 / 60) / 60
-            pjb = pjb * pai / 180
+            pjb = pjb * Math.PI / 180
             '第一缓和曲线参数方程计算
             tha = (ra + l1 ^ 2 / 24 / ra) * Math.Tan(pja / 2) + l1 / 2 - l1 ^ 3 / 240 / ra ^ 2
             q = ab - tha

@@ -59,11 +59,9 @@ Public Class Form23
             MsgBox("外距E 不是数值类型,请重新输入!", 0, "错误")
         Else
             Dim Du, LZZE, Fen, LY, LS, QXR, Miao As Double
-            Dim Pi As Object
             Dim L1, R1, T As Double
             L1 = TextBox1.Text     '凸
             LZZE = TextBox2.Text
-            Pi = 3.141592653589793
             ' Pja is typed as degrees.minutesseconds, e.g. 30.1530 gives Du 30, Fen 15, Miao 30,
             ' so L1 = 30 + (15 + 30/60)/60 = 30.2583 degrees. The 0.00000001 keeps a whole-minute
             ' angle such as 30.15 (stored just below) at 15 minutes.
@@ -71,7 +69,7 @@ Public Class Form23
             Fen = Fix((L1 - Du) * 100 + 0.00000001)
             Miao = (L1 - Du - Fen / 100) * 10000
             L1 = Du + (Fen + Miao / 60) / 60
-            L1 = (L1 / 180) * Pi
+            L1 = (L1 / 180) * Math.PI
 
             ' With LS = R·α, E = (R + LS²/24R)/cos(α/2) − R reduces to R·((1 + α²/24)/cos(α/2) −
             ' 1), so R is E over that factor. A zero deflection makes the factor zero and the
@@ -108,16 +106,14 @@ Public Class Form23
             MsgBox("切线T 不是数值类型,请重新输入!", 0, "错误")
         Else
             Dim Du, LZZE, Fen, LY, LS, QXR, Miao As Double
-            Dim Pi As Object
             Dim L1, R1, JPZ As Double
             L1 = TextBox9.Text     '凸
             JPZ = TextBox10.Text
-            Pi = 3.141592653589793
             Du = Fix(L1)
             Fen = Fix((L1 - Du) * 100 + 0.00000001)
             Miao = (L1 - Du - Fen / 100) * 10000
             L1 = Du + (Fen + Miao / 60) / 60
-            L1 = (L1 / 180) * Pi
+            L1 = (L1 / 180) * Math.PI
             ' With LS = R·α the tangent formula becomes R·((1 + α²/24)·tan(α/2) + α/2 − α³/240),
             ' so R is T over that factor.
             R1 = JPZ / ((1 + L1 ^ 2 / 24) * Math.Tan(L1 / 2) + L1 / 2 - L1 ^ 3 / 240)

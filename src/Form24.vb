@@ -13,7 +13,6 @@ Public Class Form24
         Dim L1, L2, X01, A1, B1, C1, a As Single
         Dim LA, LB, YY, YB, TB2, W, R1, R2 As Single
         Dim Yh1, Yh2, Lc As Single
-        Dim pi As Object
         ' The inputs are checked in order, and only the first non-numeric one is reported.
         If IsNumeric(TextBox1.Text) = False Then
             MsgBox("Pja不是数值类型,请重新输入!", , "错误")
@@ -43,7 +42,6 @@ Public Class Form24
                                     Ls1 = TextBox5.Text
                                     Ls2 = TextBox6.Text
                                     JD = TextBox18.Text
-                                    pi = 3.141592653589793
                                     ' The sign of the angle goes into L1 and the rest of the work
                                     ' uses its magnitude. A zero angle gives 0/0 here, which is
                                     ' NaN for Double.
@@ -56,14 +54,14 @@ Public Class Form24
                                     A1 = Math.Floor(mFRAC(Pja) * 100)
                                     B1 = (Pja - X01 - A1 / 100) * 10000
                                     Pja = X01 + ((A1 + B1 / 60) / 60)
-                                    Pja = Pja * pi / 180
+                                    Pja = Pja * Math.PI / 180
                                     L2 = Pjb / Math.Abs(Pjb)
                                     Pjb = Math.Abs(Pjb)
                                     X01 = Math.Floor(Pjb)
                                     A1 = Math.Floor(mFRAC(Pjb) * 100)
                                     B1 = (Pjb - X01 - A1 / 100) * 10000
                                     Pjb = X01 + ((A1 + B1 / 60) / 60)
-                                    Pjb = Pjb * pi / 180
+                                    Pjb = Pjb * Math.PI / 180
                                     H1 = 0
                                     ' This is the arc left on the first circle after half the
                                     ' transition. If it is negative, the run stops at the message and
@@ -179,12 +177,10 @@ Public Class Form24
     Private Sub jdzh(ByRef DMS As Double, ByRef Rad As Double)  '  角度转换成弧度
         Dim gfd, fenj As Short
         Dim miao As Double
-        Dim pi
-        pi = 3.141592653589793
         gfd = Fix(DMS)
         fenj = Fix(100 * (DMS - Fix(DMS)))
         miao = (DMS - gfd - fenj / 100) * 10000
-        Rad = (gfd + fenj / 60 + miao / 3600) / 180 * pi
+        Rad = (gfd + fenj / 60 + miao / 3600) / 180 * Math.PI
     End Sub
 
     ''' <summary>

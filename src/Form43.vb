@@ -134,7 +134,7 @@ Public Class Form43
     End Sub
 
     Private Sub JS1()
-        Dim x1, y1, x2, y2, S, S1, S2, xp, yp, ABCD, ABCDPI, A, B, C, F As Double
+        Dim x1, y1, x2, y2, S, S1, S2, xp, yp, ABCD, A, B, C, F As Double
 
         If Not IsNumeric(TextBox9.Text) Then
             MsgBox("X1 不是数值类型,请重新输入!", , "错误")
@@ -166,13 +166,12 @@ Public Class Form43
                                 y2 = CDbl(TextBox12.Text)
                                 S1 = CDbl(TextBox13.Text)
                                 S2 = CDbl(TextBox14.Text)
-                                ABCDPI = PI
                                 S = Sqrt((x1 - x2) * (x1 - x2) + (y1 - y2) * (y1 - y2))
                                 ' Bearing from point 1 to point 2 in decimal degrees, clockwise
                                 ' from north. For dx = 1, dy = 1 the bearing is 180 - 90 - 45 =
                                 ' 45. The result lies between 0 and 360. Equal y values divide by
                                 ' zero and give NaN.
-                                C = 180 - 90 * Abs(y2 - y1) / (y2 - y1) - (Atan((x2 - x1) / (y2 - y1)) * 180 / ABCDPI)
+                                C = 180 - 90 * Abs(y2 - y1) / (y2 - y1) - (Atan((x2 - x1) / (y2 - y1)) * 180 / PI)
                                 ' Converts C to the d.mmss form that jdzh reads. For C =
                                 ' 30.258333, this gives 30 + 0.15 + 0.003 = 30.153.
                                 B = Int(C) + Int(mFRAC(C) * 60) / 100 + Math.Round(mFRAC(mFRAC(C * 60)) * 60 / 10000, 5)
@@ -180,11 +179,11 @@ Public Class Form43
                                 ' the line to P. If the three distances cannot form a triangle,
                                 ' Acos returns NaN.
                                 A = (S ^ 2 + S1 ^ 2 - S2 ^ 2) / (2 * S * S1)
-                                ABCD = Acos(A) * 180 / ABCDPI
+                                ABCD = Acos(A) * 180 / PI
                                 ' Subtracting the angle takes the solution on the left of the
                                 ' direction from point 1 to point 2.
                                 F = C - ABCD
-                                A = (F / 180) * ABCDPI
+                                A = (F / 180) * PI
                                 xp = x1 + (S1) * Cos(A)
                                 yp = y1 + (S1) * Sin(A)
                                 TextBox15.Text = Format(xp, ".0000")
