@@ -42,16 +42,16 @@ Public Class Form11
         Dim M As Double
         Dim PJS As Double
         Dim MM As Double
-        Dim c As Double
-        Dim t1 As Double
-        Dim t2 As Double
+        Dim L As Double
+        Dim q1 As Double
+        Dim q2 As Double
         Dim A As Double
         Dim B As Double
         Dim E As Double
-        Dim rou As Double
-        Dim k1 As Double
-        Dim k2 As Double
-        Dim ZHZH As Double
+        Dim T2 As Double
+        Dim p1 As Double
+        Dim p2 As Double
+        Dim T1 As Double
         Dim islf As Double
         Dim jd As Double
         Dim R As Double
@@ -86,32 +86,31 @@ Public Class Form11
         PJ = D + (M + MM / 60) / 60
         PJ = PJ * PI / 180
         ' These are the spiral shift and tangent extension. For example, ls=60 and R=300 give
-        ' k=0.5 and t=29.99.
-        k1 = ls1 ^ 2 / 24 / R
-        k2 = ls2 ^ 2 / 24 / R
-        t1 = ls1 / 2 - ls1 ^ 3 / 240 / R ^ 2
-        t2 = ls2 / 2 - ls2 ^ 3 / 240 / R ^ 2
-        ' ZHZH is T1 and rou is T2. Each one uses the opposite spiral's shift. A deflection of 0
+        ' p=0.5 and q=29.99.
+        p1 = ls1 ^ 2 / 24 / R
+        p2 = ls2 ^ 2 / 24 / R
+        q1 = ls1 / 2 - ls1 ^ 3 / 240 / R ^ 2
+        q2 = ls2 / 2 - ls2 ^ 3 / 240 / R ^ 2
+        ' Each tangent uses the opposite spiral's shift. A deflection of 0
         ' divides by zero.
-        ZHZH = (R + k2 - (R + k1) * Cos(PJ)) / Sin(PJ) + t1
-        rou = (R + k1 - (R + k2) * Cos(PJ)) / Sin(PJ) + t2
+        T1 = (R + p2 - (R + p1) * Cos(PJ)) / Sin(PJ) + q1
+        T2 = (R + p1 - (R + p2) * Cos(PJ)) / Sin(PJ) + q2
         ' A and B are the spiral angles in radians. The circular arc (PJ-A-B)*R stays positive
         ' only while PJ > A+B.
         A = ls1 / 2 / R
         B = ls2 / 2 / R
-        c = ls1 + (PJ - A - B) * R + ls2
-        E = (R + k1 / 2 + k2 / 2) / Cos(PJ / 2) - R
+        L = ls1 + (PJ - A - B) * R + ls2
+        E = (R + p1 / 2 + p2 / 2) / Cos(PJ / 2) - R
         Dim zh As Double
-        Dim HZ As Double
+        Dim HY As Double
         Dim yh As Double
         Dim QZ As Double
-        Dim YZ As Double
-        ' HZ is ZH+Ls1 and is shown in the box labelled HY. YZ is shown in the box labelled HZ.
-        zh = jd - ZHZH
-        HZ = zh + ls1
+        Dim HZ As Double
+        zh = jd - T1
+        HY = zh + ls1
         QZ = zh + ls1 + (PJ - A - B) * R / 2
-        yh = zh + c - ls2
-        YZ = yh + ls2
+        yh = zh + L - ls2
+        HZ = yh + ls2
         Dim qxx As Double
         Dim qx As Double
         Dim qxy As Double
@@ -126,10 +125,10 @@ Public Class Form11
 
             Else
                 ' In the circular part the angle is the arc angle plus the spiral angle ls1/2R,
-                ' offset by t1 and k1.
-                qx = t1 + R * Sin((qxx - ls1) / R + ls1 / 2 / R)
+                ' offset by q1 and p1.
+                qx = q1 + R * Sin((qxx - ls1) / R + ls1 / 2 / R)
 
-                qxy = k1 + R * (1 - Cos((qxx - ls1) / R + ls1 / 2 / R))
+                qxy = p1 + R * (1 - Cos((qxx - ls1) / R + ls1 / 2 / R))
 
             End If
         Else
@@ -139,21 +138,21 @@ Public Class Form11
                 qxy = qxx ^ 3 / 6 / R / ls2 - qxx ^ 7 / 336 / R / R / R / ls2 ^ 3 + qxx ^ 11 / 42240 / R ^ 5 / ls2 ^ 5
 
             Else
-                qx = t2 + R * Sin((qxx - ls2) / R + ls2 / 2 / R)
+                qx = q2 + R * Sin((qxx - ls2) / R + ls2 / 2 / R)
 
-                qxy = k2 + R * (1 - Cos((qxx - ls2) / R + ls2 / 2 / R))
+                qxy = p2 + R * (1 - Cos((qxx - ls2) / R + ls2 / 2 / R))
 
             End If
         End If
-        TextBox7.Text = Format(ZHZH, ".000") '交点到ZH点的距离
-        TextBox8.Text = Format(rou, ".000")
+        TextBox7.Text = Format(T1, ".000") '交点到ZH点的距离
+        TextBox8.Text = Format(T2, ".000")
         TextBox9.Text = Format(E, ".000")   '外编距 
-        TextBox10.Text = Format(c, ".000")  '缓圆总长
+        TextBox10.Text = Format(L, ".000")  '缓圆总长
         TextBox11.Text = Format(zh, ".000") 'ZH点里程
-        TextBox12.Text = Format(HZ, ".000")
+        TextBox12.Text = Format(HY, ".000")
         TextBox13.Text = Format(QZ, ".000") '曲中 
         TextBox14.Text = Format(yh, ".000") '圆缓 
-        TextBox15.Text = Format(YZ, ".000")
+        TextBox15.Text = Format(HZ, ".000")
         TextBox16.Text = Format(qx, ".000") '切X 
         TextBox17.Text = Format(qxy, ".000") '切Y 
 
