@@ -9,7 +9,7 @@ Public Class Form12
     End Sub
 
     Private Sub JS()
-        Dim Pja, Ls, JD, R, Gang1, Gang2, JS1, JS2, Wang1, Wang2, T1, T2, L, E As Double
+        Dim Pja, Ls, JD, R, Ls1, Ls2, P1, P2, Beta1, Beta2, T1, T2, L, E As Double
         '数据有效性检查
         If Not IsNumeric(Me.TextBox1.Text) Then
             MsgBox("偏角Pja不是数值类型,请重新输入!", , "错误")
@@ -34,14 +34,14 @@ Public Class Form12
         JD = Me.TextBox4.Text
 
 
-        Dim f1, f2, f3 As Double
+        Dim Du, Fen, Miao As Double
         '计算过程
-        ' Pja is typed as D.MMSS, e.g. 30.1530 gives f1=30, f2=15, f3=30, so 30 + (15 + 30/60)/60
+        ' Pja is typed as D.MMSS, e.g. 30.1530 gives Du=30, Fen=15, Miao=30, so 30 + (15 + 30/60)/60
         ' = 30.2583 degrees before conversion to radians.
-        f1 = Int(Pja)
-        f2 = Int(mFRAC(Pja) * 100)
-        f3 = (Pja - f1 - f2 / 100) * 10000
-        Pja = f1 + (f2 + f3 / 60) / 60
+        Du = Int(Pja)
+        Fen = Int(mFRAC(Pja) * 100)
+        Miao = (Pja - Du - Fen / 100) * 10000
+        Pja = Du + (Fen + Miao / 60) / 60
         Pja = (Pja * Math.PI) / (180)
 
         Dim Q1, Q2 As Double
@@ -50,42 +50,42 @@ Public Class Form12
         ' NaN.
         R = (E + Math.Sqrt(E * E - 4 * (1 / Math.Cos(Pja / 2) - 1) * Ls * Ls / 24 / Math.Cos(Pja / 2))) / 2 / (1 / Math.Cos(Pja / 2) - 1)
 
-        Gang1 = Ls
-        Gang2 = Ls
+        Ls1 = Ls
+        Ls2 = Ls
 
         ' Shift of the circular arc caused by each spiral.
-        JS1 = Gang1 ^ 2 / 24 / R
-        JS2 = Gang2 ^ 2 / 24 / R
+        P1 = Ls1 ^ 2 / 24 / R
+        P2 = Ls2 ^ 2 / 24 / R
 
         ' Tangent offset of each spiral, Ls/2 - Ls³/240R².
-        Q1 = Gang1 / 2 - Gang1 ^ 3 / 240 / R ^ 2
-        Q2 = Gang2 / 2 - Gang2 ^ 3 / 240 / R ^ 2
+        Q1 = Ls1 / 2 - Ls1 ^ 3 / 240 / R ^ 2
+        Q2 = Ls2 / 2 - Ls2 ^ 3 / 240 / R ^ 2
 
-        ' Spiral angle in radians; the arc left between spirals is Pja - Wang1 - Wang2.
-        Wang1 = Gang1 / 2 / R
-        Wang2 = Gang2 / 2 / R
+        ' Spiral angle in radians; the arc left between spirals is Pja - Beta1 - Beta2.
+        Beta1 = Ls1 / 2 / R
+        Beta2 = Ls2 / 2 / R
 
-        ' Unequal-spiral form; with Gang1 = Gang2 it reduces to (R + JS)·tan(Pja/2) + Q.
-        T1 = ((R + JS2) - (R + JS1) * Math.Cos(Pja)) / Math.Sin(Pja) + Q1
-        T2 = ((R + JS1) - (R + JS2) * Math.Cos(Pja)) / Math.Sin(Pja) + Q2
+        ' Unequal-spiral form; with Ls1 = Ls2 it reduces to (R + P)·tan(Pja/2) + Q.
+        T1 = ((R + P2) - (R + P1) * Math.Cos(Pja)) / Math.Sin(Pja) + Q1
+        T2 = ((R + P1) - (R + P2) * Math.Cos(Pja)) / Math.Sin(Pja) + Q2
 
-        L = Gang1 + (Pja - Wang1 - Wang2) * R + Gang2
-        E = (R + JS1 / 2 + JS2 / 2) / Math.Cos(Pja / 2) - R
+        L = Ls1 + (Pja - Beta1 - Beta2) * R + Ls2
+        E = (R + P1 / 2 + P2 / 2) / Math.Cos(Pja / 2) - R
 
-        Dim TD1, BD1, BC As Double
+        Dim ZH, QZ, YH As Double
         ' ZH = JD - T1; QZ adds the first spiral and half the arc; YH is ZH + L minus the second
         ' spiral.
-        TD1 = JD - T1
-        BD1 = TD1 + Gang1 + (Pja - Wang1 - Wang2) * R / 2
-        BC = TD1 + L - Gang2
+        ZH = JD - T1
+        QZ = ZH + Ls1 + (Pja - Beta1 - Beta2) * R / 2
+        YH = ZH + L - Ls2
 
         Me.TextBox5.Text = Format(R, ".000")
         Me.TextBox6.Text = Format(T1, ".000")
         Me.TextBox7.Text = Format(T2, ".000")
         Me.TextBox8.Text = Format(L, ".000")
-        Me.TextBox9.Text = Format(TD1, ".000")
-        Me.TextBox10.Text = Format(BD1, ".000")
-        Me.TextBox11.Text = Format(BC, ".000")
+        Me.TextBox9.Text = Format(ZH, ".000")
+        Me.TextBox10.Text = Format(QZ, ".000")
+        Me.TextBox11.Text = Format(YH, ".000")
 
     End Sub
     Function mFRAC(ByVal str1 As Double) As Double '返回小数部分的函数。
