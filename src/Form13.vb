@@ -26,10 +26,10 @@ Partial Public Class Form13
             MsgBox("交点JD不是数值类型,请重新输入!", 0, "错误")
             Exit Sub
         End If
-        Dim Pja, T, Ls, A, B, C, JD, a1, b1, c1, d1, e1, f1, g1, h1, EE As Double
+        Dim Pja, T, Ls, A, B, C, JD, Du, Fen, Miao, E As Double
         Dim i As Integer
-        Dim r, s1, s2, p1, p2, q1, q2, Fai1, Fai2, Fai, Rr As Double
-        Dim Jc, Lc1, Lc2, LC, tj, t1, t2, rr1, rr2 As Double
+        Dim Q1, Q2, Ls1, Ls2, P1, P2, Beta1, Beta2 As Double
+        Dim L, ZH, QZ, YH, R As Double
 
         Pja = TextBox1.Text
         T = TextBox2.Text
@@ -37,11 +37,11 @@ Partial Public Class Form13
         JD = TextBox4.Text
 
         ' Pja is typed as degrees.minutes-seconds packed into one number. For example, 30.1530
-        ' gives a1=30, c1=15 and e1=30, so 30+(15+30/60)/60 = 30.2583 degrees.
-        a1 = Math.Floor(Pja)
-        c1 = Math.Floor(mFRAC(Pja) * 100)
-        e1 = (Pja - a1 - c1 / 100) * 10000
-        Pja = a1 + (c1 + e1 / 60) / 60
+        ' gives Du=30, Fen=15 and Miao=30, so 30+(15+30/60)/60 = 30.2583 degrees.
+        Du = Math.Floor(Pja)
+        Fen = Math.Floor(mFRAC(Pja) * 100)
+        Miao = (Pja - Du - Fen / 100) * 10000
+        Pja = Du + (Fen + Miao / 60) / 60
 
         Pja = (Pja * Math.PI) / 180
 
@@ -50,36 +50,36 @@ Partial Public Class Form13
         C = Ls * Ls / 24 * A
         ' Starting radius from A·R² + B·R + C = 0, which is T = (R + Ls²/24R)·tan(Pja/2) +
         ' Ls/2 multiplied by R. If B² < 4AC, the root is NaN.
-        rr1 = (-B + System.Math.Sqrt(B * B - 4 * A * C)) / 2 / A
+        R = (-B + System.Math.Sqrt(B * B - 4 * A * C)) / 2 / A
 
-        p1 = Ls        'Ls1
-        p2 = Ls        'Ls2
-        ' Shift and tangent offsets use the starting radius and stay fixed while rr1 is
+        Ls1 = Ls
+        Ls2 = Ls
+        ' Shift and tangent offsets use the starting radius and stay fixed while R is
         ' refined below.
-        q1 = p1 ^ 2 / 24 / rr1
-        q2 = p2 ^ 2 / 24 / rr1
-        s1 = p1 / 2 - p1 ^ 3 / 240 / rr1 ^ 2
-        s2 = p2 / 2 - p2 ^ 3 / 240 / rr1 ^ 2
-        Fai1 = p1 / 2 / rr1
-        Fai2 = p2 / 2 / rr1
+        P1 = Ls1 ^ 2 / 24 / R
+        P2 = Ls2 ^ 2 / 24 / R
+        Q1 = Ls1 / 2 - Ls1 ^ 3 / 240 / R ^ 2
+        Q2 = Ls2 / 2 - Ls2 ^ 3 / 240 / R ^ 2
+        Beta1 = Ls1 / 2 / R
+        Beta2 = Ls2 / 2 / R
 
-        Dim TTT As Double
-        TTT = (rr1 + q2 - (rr1 + q1) * Math.Cos(Pja)) / System.Math.Sin(Pja) + s1
+        Dim T1 As Double
+        T1 = (R + P2 - (R + P1) * Math.Cos(Pja)) / System.Math.Sin(Pja) + Q1
 
-        Dim TTT2 As Double
-        TTT2 = (rr1 + q1 - (rr1 + q2) * System.Math.Cos(Pja)) / System.Math.Sin(Pja) + s2
+        Dim T2 As Double
+        T2 = (R + P1 - (R + P2) * System.Math.Cos(Pja)) / System.Math.Sin(Pja) + Q2
 
         i = 0
         ' The tangent length grows by about tan(Pja/2) per unit of radius, so each pass
-        ' corrects rr1 by the miss divided by that slope. A squared miss under 0.0001 (0.01 m)
+        ' corrects R by the miss divided by that slope. A squared miss under 0.0001 (0.01 m)
         ' sets i to 20, so one more correction runs before the exit. The loop stops after at
         ' most 21 passes.
         Do
-            If (T - TTT) * (T - TTT) < 0.0001 Then
+            If (T - T1) * (T - T1) < 0.0001 Then
                 i = 20
             End If
-            rr1 = rr1 + (T - TTT) / System.Math.Tan(Pja / 2)
-            TTT = (rr1 + q2 - (rr1 + q1) * System.Math.Cos(Pja)) / System.Math.Sin(Pja) + s1
+            R = R + (T - T1) / System.Math.Tan(Pja / 2)
+            T1 = (R + P2 - (R + P1) * System.Math.Cos(Pja)) / System.Math.Sin(Pja) + Q1
             i = i + 1
             If i > 20 Then
                 Exit Do
@@ -87,25 +87,25 @@ Partial Public Class Form13
         Loop
 
         ' Two spirals plus the circular arc left after each spiral takes Ls/2R radians.
-        LC = p1 + (Pja - Fai1 - Fai2) * rr1 + p2
+        L = Ls1 + (Pja - Beta1 - Beta2) * R + Ls2
 
-        EE = (rr1 + q1 / 2 + q2 / 2) / System.Math.Cos(Pja / 2) - rr1
+        E = (R + P1 / 2 + P2 / 2) / System.Math.Cos(Pja / 2) - R
 
         ' ZH is the intersection chainage minus the tangent length.
-        tj = JD - TTT
+        ZH = JD - T1
 
         ' QZ is ZH plus one spiral plus half the circular arc. YH is the curve end less the
         ' second spiral.
-        t1 = tj + p1 + (Pja - Fai1 - Fai2) * rr1 / 2
-        t2 = tj + LC - p2
+        QZ = ZH + Ls1 + (Pja - Beta1 - Beta2) * R / 2
+        YH = ZH + L - Ls2
 
-        TextBox5.Text = Format(rr1, ".000")
-        TextBox6.Text = Format(TTT, ".000")
-        TextBox7.Text = Format(EE, ".000")
-        TextBox8.Text = Format(LC, ".000")
-        TextBox9.Text = Format(tj, ".000")
-        TextBox10.Text = Format(t1, ".000")
-        TextBox11.Text = Format(t2, ".000")
+        TextBox5.Text = Format(R, ".000")
+        TextBox6.Text = Format(T1, ".000")
+        TextBox7.Text = Format(E, ".000")
+        TextBox8.Text = Format(L, ".000")
+        TextBox9.Text = Format(ZH, ".000")
+        TextBox10.Text = Format(QZ, ".000")
+        TextBox11.Text = Format(YH, ".000")
 
     End Sub
 
