@@ -30,19 +30,19 @@ Public Class Form14
         If Not IsNumeric(TextBox5.Text) Then
             MsgBox("交点jda不是数值类型,请重新输入!", 0, "错误") : Exit Sub
         End If
-        Dim a, du, fen, miao, JD, Pja, Pjb, a1, a2, pai2, x03 As Double
-        Dim x1, x01, x02 As Double
-        Dim Ta, t1, t2, y01, y02, x, LY, GL, Q, L As Double
-        Dim h1, fu1 As Double
+        Dim ab, du, fen, miao, JD, Pja, Pjb, B, A, Pjab, C As Double
+        Dim ZH, Ta, Tb As Double
+        Dim GQ, La, Lb, T1, T2, R, Ls, L, JDb, YH As Double
+        Dim SignA, SignB As Double
         Pja = TextBox1.Text
         Pjb = TextBox2.Text
-        a = TextBox3.Text
-        LY = TextBox4.Text
+        ab = TextBox3.Text
+        Ls = TextBox4.Text
         JD = TextBox5.Text
-        LY += 0.00000000001
+        Ls += 0.00000000001
         ' Both angles must be nonzero: zero gives 0/0 here and a zero divisor in the Sin terms
         ' below.
-        h1 = Pja / Math.Abs(Pja)
+        SignA = Pja / Math.Abs(Pja)
         Pja = Math.Abs(Pja)
         du = Math.Floor(Pja)
         ' Angles are entered as packed D.MMSS: 12.3045 gives du 12, fen 30, miao 45, so Pja = 12 +
@@ -51,44 +51,44 @@ Public Class Form14
         miao = (Pja - du - fen / 100) * 10000
         Pja = du + (fen + miao / 60) / 60
         Pja = Pja * Math.PI / 180
-        fu1 = Pjb / Math.Abs(Pjb)
+        SignB = Pjb / Math.Abs(Pjb)
         Pjb = Math.Abs(Pjb)
         du = Math.Floor(Pjb)
         fen = Math.Floor(mFRAC(Pjb) * 100)
         miao = (Pjb - du - fen / 100) * 10000
         Pjb = du + (fen + miao / 60) / 60
         Pjb = Pjb * Math.PI / 180
-        pai2 = Pja + Pjb
-        a2 = (1 - Math.Cos(Pja)) / Math.Sin(Pja) + (1 - Math.Cos(Pjb)) / Math.Sin(Pjb)
-        a1 = -a
-        x03 = (Math.Pow(LY, 2) / 24) * (1 / Math.Sin(Pja) + 1 / Math.Sin(Pjb))
-        ' Takes the larger root of a2*x^2 - a*x + x03 = 0. The result is NaN unless a^2 >=
-        ' 4*a2*x03.
-        x = (a + Math.Sqrt(Math.Pow(a1, 2) - 4 * a2 * x03)) / 2 / a2
-        GL = pai2 * x + LY
-        x01 = LY / 2 + (x - (x + (Math.Pow(LY, 2)) / 24 / x) * Math.Cos(Pja)) / Math.Sin(Pja)
-        x02 = LY / 2 + (x - (x + (Math.Pow(LY, 2)) / 24 / x) * Math.Cos(Pjb)) / Math.Sin(Pjb)
-        y01 = (x + (Math.Pow(LY, 2)) / 24 / x - x * Math.Cos(Pja)) / Math.Sin(Pja)
-        y02 = (x + (Math.Pow(LY, 2)) / 24 / x - x * Math.Cos(Pjb)) / Math.Sin(Pjb)
-        t1 = x * Pja + LY / 2
-        t2 = x * Pjb + LY / 2
-        ' The intersection chainage minus the tangent x01 gives the first key-point chainage. Ta,
-        ' L and Q are measured on from it.
-        x1 = JD - x01
-        Ta = x1 + t1
-        L = x1 + t1 + t2 - LY
-        Q = Ta + y02
+        Pjab = Pja + Pjb
+        A = (1 - Math.Cos(Pja)) / Math.Sin(Pja) + (1 - Math.Cos(Pjb)) / Math.Sin(Pjb)
+        B = -ab
+        C = (Math.Pow(Ls, 2) / 24) * (1 / Math.Sin(Pja) + 1 / Math.Sin(Pjb))
+        ' Takes the larger root of A*R^2 - ab*R + C = 0. The result is NaN unless ab^2 >=
+        ' 4*A*C.
+        R = (ab + Math.Sqrt(Math.Pow(B, 2) - 4 * A * C)) / 2 / A
+        L = Pjab * R + Ls
+        Ta = Ls / 2 + (R - (R + (Math.Pow(Ls, 2)) / 24 / R) * Math.Cos(Pja)) / Math.Sin(Pja)
+        Tb = Ls / 2 + (R - (R + (Math.Pow(Ls, 2)) / 24 / R) * Math.Cos(Pjb)) / Math.Sin(Pjb)
+        T1 = (R + (Math.Pow(Ls, 2)) / 24 / R - R * Math.Cos(Pja)) / Math.Sin(Pja)
+        T2 = (R + (Math.Pow(Ls, 2)) / 24 / R - R * Math.Cos(Pjb)) / Math.Sin(Pjb)
+        La = R * Pja + Ls / 2
+        Lb = R * Pjb + Ls / 2
+        ' The intersection chainage minus the tangent Ta gives the first key-point chainage, ZH.
+        ' GQ, YH and JDb are measured on from it.
+        ZH = JD - Ta
+        GQ = ZH + La
+        YH = ZH + La + Lb - Ls
+        JDb = GQ + T2
         ' The ".000" pattern drops the leading zero, so 0.5 shows as ".500".
-        TextBox6.Text = Format(x, ".000")
-        TextBox7.Text = Format(x01, ".000")
-        TextBox8.Text = Format(x02, ".000")
-        TextBox9.Text = Format(y01, ".000")
-        TextBox10.Text = Format(y02, ".000")
-        TextBox11.Text = Format(GL, ".000")
-        TextBox12.Text = Format(x1, ".000")
-        TextBox13.Text = Format(Ta, ".000")
-        TextBox14.Text = Format(L, ".000")
-        TextBox15.Text = Format(Q, ".000")
+        TextBox6.Text = Format(R, ".000")
+        TextBox7.Text = Format(Ta, ".000")
+        TextBox8.Text = Format(Tb, ".000")
+        TextBox9.Text = Format(T1, ".000")
+        TextBox10.Text = Format(T2, ".000")
+        TextBox11.Text = Format(L, ".000")
+        TextBox12.Text = Format(ZH, ".000")
+        TextBox13.Text = Format(GQ, ".000")
+        TextBox14.Text = Format(YH, ".000")
+        TextBox15.Text = Format(JDb, ".000")
     End Sub
     Function mFRAC(ByVal str1 As Double) As Double
         ' Callers pass absolute values, so this is the fractional part, for example 12.3045 gives
