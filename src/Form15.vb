@@ -133,7 +133,7 @@ Public Class Form15
 
 
         Dim Pja, Pja_D, Pja_F, Pja_M As Double
-        Dim E, Ls, JD, R, Z1, Z2, Lh, Yh, Tt1, Tt2, Zh, Qz, T, L, T2, A2, B2 As Double
+        Dim E, Ls, JD, R, Ls1, Ls2, P1, P2, Yh, Q1, Q2, Zh, Qz, T, L, T2, Beta1, Beta2 As Double
 
         Pja = TextBox1.Text
         E = TextBox2.Text
@@ -159,46 +159,44 @@ Public Class Form15
         ' R above is the larger root of (sec(Pja/2) − 1)·R² − E·R + sec(Pja/2)·Ls²/24 = 0. It
         ' comes from E = (R + p)·sec(Pja/2) − R with p = Ls²/24R. If E is too small for Ls, the
         ' root is NaN and every output is NaN.
-        Z1 = Ls
-        Z2 = Ls
+        Ls1 = Ls
+        Ls2 = Ls
 
-        ' Yh holds the second spiral's shift p until it is overwritten with the YH chainage. T,
-        ' T2, L and E must all be computed before that overwrite.
-        Lh = Z1 ^ 2 / 24 / R
-        Yh = Z2 ^ 2 / 24 / R
+        P1 = Ls1 ^ 2 / 24 / R
+        P2 = Ls2 ^ 2 / 24 / R
 
 
         '求得p1
-        Tt1 = Z1 / 2 - Z1 ^ 3 / 240 / R ^ 2
-        ' Tt1 and Tt2 are the tangent offsets q = Ls/2 − Ls³/240R².
-        Tt2 = Z2 / 2 - Z2 ^ 3 / 240 / R ^ 2
+        Q1 = Ls1 / 2 - Ls1 ^ 3 / 240 / R ^ 2
+        ' Q1 and Q2 are the tangent offsets q = Ls/2 − Ls³/240R².
+        Q2 = Ls2 / 2 - Ls2 ^ 3 / 240 / R ^ 2
 
 
-        ' A2 and B2 are the angles the two spirals turn, Ls/2R in radians.
-        A2 = Z1 / 2 / R
-        B2 = Z2 / 2 / R
+        ' Beta1 and Beta2 are the angles the two spirals turn, Ls/2R in radians.
+        Beta1 = Ls1 / 2 / R
+        Beta2 = Ls2 / 2 / R
 
         '求出T
-        T = (R + Yh - (R + Lh) * Math.Cos(Pja)) / Math.Sin(Pja) + Tt1
+        T = (R + P2 - (R + P1) * Math.Cos(Pja)) / Math.Sin(Pja) + Q1
         ' With equal spirals both tangents reduce to (R + p)·tan(Pja/2) + q.
-        T2 = (R + Lh - (R + Yh) * Math.Cos(Pja)) / Math.Sin(Pja) + Tt2
+        T2 = (R + P1 - (R + P2) * Math.Cos(Pja)) / Math.Sin(Pja) + Q2
 
 
-        ' The arc keeps Pja − A2 − B2 of the turn. If the spirals turn more than Pja, this term
+        ' The arc keeps Pja − Beta1 − Beta2 of the turn. If the spirals turn more than Pja, this term
         ' goes negative.
-        L = Z1 + (Pja - A2 - B2) * R + Z2
+        L = Ls1 + (Pja - Beta1 - Beta2) * R + Ls2
 
         '求得E
-        E = (R + Lh / 2 + Yh / 2) / Math.Cos(Pja / 2) - R
+        E = (R + P1 / 2 + P2 / 2) / Math.Cos(Pja / 2) - R
 
         '求得ZH
         Zh = JD - T
 
         '求得qZ
-        Qz = Zh + Z1 + (Pja - A2 - B2) * R / 2
+        Qz = Zh + Ls1 + (Pja - Beta1 - Beta2) * R / 2
 
         '求得YH
-        Yh = Zh + L - Z2
+        Yh = Zh + L - Ls2
 
         ' The ".000" format shows three decimals. Values below 1 show no leading zero, so 0.5
         ' appears as ".500".
@@ -243,14 +241,14 @@ Public Class Form15
         End If
 
 
-        Dim Pja, T, Pja_D, Pja_F, Pja_M, R, Z1, Lh, Yh, Tt1, Tt2, L, C As Double
+        Dim Pja, T, Pja_D, Pja_F, Pja_M, R, Ls, P1, P2, Q1, Q2, L, C As Double
         Dim i As Integer
-        Dim H1, H2, A1, B1, A2, B2, JDa, qZ1, E1 As Double
+        Dim Ls1, Ls2, A1, B1, Beta1, Beta2, JD, QZ, E As Double
 
         Pja = TextBox19.Text
         T = TextBox20.Text
-        Z1 = TextBox21.Text
-        JDa = TextBox22.Text
+        Ls = TextBox21.Text
+        JD = TextBox22.Text
 
         '将偏角转化为弧度
         Pja_D = System.Math.Floor(Pja)
@@ -261,57 +259,57 @@ Public Class Form15
         Pja = (Pja * Math.PI) / 180
 
         A1 = System.Math.Tan(Pja / 2)
-        B1 = Z1 / 2 - T
-        C = Z1 * Z1 / 24 * A1
+        B1 = Ls / 2 - T
+        C = Ls * Ls / 24 * A1
         ' The starting R solves T = (R + p)·tan(Pja/2) + Ls/2 and drops the Ls³ term of q. The
         ' loop below closes the remaining gap.
         R = (-B1 + Math.Sqrt(B1 * B1 - 4 * A1 * C)) / 2 / A1
 
-        H1 = Z1
-        H2 = Z1
-        Lh = H1 ^ 2 / 24 / R
-        Yh = H2 ^ 2 / 24 / R
+        Ls1 = Ls
+        Ls2 = Ls
+        P1 = Ls1 ^ 2 / 24 / R
+        P2 = Ls2 ^ 2 / 24 / R
 
         '求P1
-        Tt1 = H1 / 2 - H1 ^ 3 / 240 / R ^ 2
-        Tt2 = H2 / 2 - H2 ^ 3 / 240 / R ^ 2
+        Q1 = Ls1 / 2 - Ls1 ^ 3 / 240 / R ^ 2
+        Q2 = Ls2 / 2 - Ls2 ^ 3 / 240 / R ^ 2
 
-        A2 = H1 / 2 / R
-        B2 = H2 / 2 / R
+        Beta1 = Ls1 / 2 / R
+        Beta2 = Ls2 / 2 / R
 
-        Dim T11, T22, xTT, yTT As Double
+        Dim T1, T2, ZH, YH As Double
 
         '求切线长
-        T11 = (R + Yh - (R + Lh) * Math.Cos(Pja)) / Math.Sin(Pja) + Tt1
-        T22 = (R + Lh - (R + Yh) * Math.Cos(Pja)) / Math.Sin(Pja) + Tt2
+        T1 = (R + P2 - (R + P1) * Math.Cos(Pja)) / Math.Sin(Pja) + Q1
+        T2 = (R + P1 - (R + P2) * Math.Cos(Pja)) / Math.Sin(Pja) + Q2
         '求R
         i = 0
-        ' At most 21 passes. Each pass adds (T − T11)/tan(Pja/2), because T grows by about
+        ' At most 21 passes. Each pass adds (T − T1)/tan(Pja/2), because T grows by about
         ' tan(Pja/2) per unit of R. If it never converges, the last R is shown with no warning.
         While i <= 20
-            ' The test is (T − T11)² < 0.0001, that is |T − T11| < 0.01. Setting i = 20 still lets
+            ' The test is (T − T1)² < 0.0001, that is |T − T1| < 0.01. Setting i = 20 still lets
             ' this pass apply one more correction before the loop exits.
-            If (T - T11) * (T - T11) < 0.0001 Then i = 20
-            R = R + (T - T11) / Math.Tan(Pja / 2)
+            If (T - T1) * (T - T1) < 0.0001 Then i = 20
+            R = R + (T - T1) / Math.Tan(Pja / 2)
 
-            T11 = (R + Yh - (R + Lh) * Math.Cos(Pja)) / Math.Sin(Pja) + Tt1
+            T1 = (R + P2 - (R + P1) * Math.Cos(Pja)) / Math.Sin(Pja) + Q1
             i = i + 1
         End While
 
-        L = H1 + (Pja - A2 - B2) * R + H2
+        L = Ls1 + (Pja - Beta1 - Beta2) * R + Ls2
 
-        E1 = (R + Lh / 2 + Yh / 2) / Math.Cos(Pja / 2) - R
-        xTT = JDa - T11
-        qZ1 = xTT + H1 + (Pja - A2 - B2) * R / 2
-        yTT = xTT + L - H2
+        E = (R + P1 / 2 + P2 / 2) / Math.Cos(Pja / 2) - R
+        ZH = JD - T1
+        QZ = ZH + Ls1 + (Pja - Beta1 - Beta2) * R / 2
+        YH = ZH + L - Ls2
 
         TextBox25.Text = Format(R, ".000")
-        TextBox26.Text = Format(T11, ".000")
-        TextBox27.Text = Format(E1, ".000")
+        TextBox26.Text = Format(T1, ".000")
+        TextBox27.Text = Format(E, ".000")
         TextBox28.Text = Format(L, ".000")
-        TextBox29.Text = Format(xTT, ".000")
-        TextBox30.Text = Format(qZ1, ".000")
-        TextBox31.Text = Format(yTT, ".000")
+        TextBox29.Text = Format(ZH, ".000")
+        TextBox30.Text = Format(QZ, ".000")
+        TextBox31.Text = Format(YH, ".000")
     End Sub
 
     Private Sub JS2()
@@ -346,20 +344,20 @@ Public Class Form15
             Exit Sub
         End If
 
-        Dim Pja, Pja_D, Pja_F, Pja_M, JD, R, L, D, k As Double
-        Dim X, JD1, JD2, A1, A2, B1, B2, x3, y3, Y1, Nx2, Ny2 As Double
+        Dim Pja, Pja_D, Pja_F, Pja_M, JD, R, L, E, k As Double
+        Dim Li, Ls1, Ls2, P1, P2, Beta1, Beta2, Q1, Q2, Lp, X, Y As Double
 
-        X = TextBox37.Text
+        Li = TextBox37.Text
         JD = TextBox38.Text
         Pja = TextBox39.Text
         R = TextBox40.Text
-        JD1 = TextBox41.Text
-        JD2 = TextBox42.Text
+        Ls1 = TextBox41.Text
+        Ls2 = TextBox42.Text
 
-        ' Adding this keeps JD1 and JD2 above zero. The spiral series below divide by them, so a
+        ' Adding this keeps Ls1 and Ls2 above zero. The spiral series below divide by them, so a
         ' curve with no transition would otherwise divide by zero.
-        JD1 = JD1 + 0.0000000001
-        JD2 = JD2 + 0.0000000001
+        Ls1 = Ls1 + 0.0000000001
+        Ls2 = Ls2 + 0.0000000001
 
         ' k is +1 or −1. A deflection of 0 makes it 0/0, which is NaN.
         k = Pja / Math.Abs(Pja)
@@ -372,71 +370,71 @@ Public Class Form15
 
         Pja = (Pja * Math.PI) / 180
         '求p1
-        A1 = JD1 ^ 2 / 24 / R
-        A2 = JD2 ^ 2 / 24 / R
+        P1 = Ls1 ^ 2 / 24 / R
+        P2 = Ls2 ^ 2 / 24 / R
 
-        x3 = (JD1 / 2 - JD1 ^ 3 / 240 / R ^ 2)
-        y3 = (JD2 / 2 - JD2 ^ 3 / 240 / R ^ 2)
+        Q1 = (Ls1 / 2 - Ls1 ^ 3 / 240 / R ^ 2)
+        Q2 = (Ls2 / 2 - Ls2 ^ 3 / 240 / R ^ 2)
 
-        B1 = JD1 / 2 / R
-        B2 = JD2 / 2 / R
+        Beta1 = Ls1 / 2 / R
+        Beta2 = Ls2 / 2 / R
 
         '求切线长
-        Dim T, TT1, ZH, HY, qZ, YH, HZ As Double
-        T = (R + A2 - (R + A1) * Math.Cos(Pja)) / Math.Sin(Pja) + x3
-        TT1 = (R + A1 - (R + A2) * Math.Cos(Pja)) / Math.Sin(Pja) + y3
+        Dim T1, T2, ZH, HY, qZ, YH, HZ As Double
+        T1 = (R + P2 - (R + P1) * Math.Cos(Pja)) / Math.Sin(Pja) + Q1
+        T2 = (R + P1 - (R + P2) * Math.Cos(Pja)) / Math.Sin(Pja) + Q2
 
-        L = JD1 + (Pja - B1 - B2) * R + JD2
+        L = Ls1 + (Pja - Beta1 - Beta2) * R + Ls2
 
         '求外距E
-        D = (R + A1 / 2 + A2 / 2) / Math.Cos(Pja / 2) - R
+        E = (R + P1 / 2 + P2 / 2) / Math.Cos(Pja / 2) - R
 
-        ZH = JD - T
-        HY = ZH + JD1
-        qZ = ZH + JD1 + (Pja - B1 - B2) * R / 2
-        YH = ZH + L - JD2
-        HZ = YH + JD2
+        ZH = JD - T1
+        HY = ZH + Ls1
+        qZ = ZH + Ls1 + (Pja - Beta1 - Beta2) * R / 2
+        YH = ZH + L - Ls2
+        HZ = YH + Ls2
 
         ' Points up to QZ are measured from ZH along the first spiral. Later points are measured
-        ' back from HZ (YH + JD2) along the second spiral. A chainage before ZH or past HZ makes
-        ' Y1 negative.
-        If X <= qZ Then
-            Y1 = X - ZH
-            If Y1 <= JD1 Then
+        ' back from HZ (YH + Ls2) along the second spiral. A chainage before ZH or past HZ makes
+        ' Lp negative.
+        If Li <= qZ Then
+            Lp = Li - ZH
+            If Lp <= Ls1 Then
                 ' These are the clothoid series x = l − l⁵/40R²Ls² + l⁹/3456R⁴Ls⁴ and y = l³/6RLs
                 ' − l⁷/336R³Ls³ + l¹¹/42240R⁵Ls⁵.
-                Nx2 = Y1 - Y1 ^ 5 / 40 / R ^ 2 / JD1 / JD1 + Y1 ^ 9 / 3456 / R ^ 4 / JD1 ^ 4
-                Ny2 = Y1 ^ 3 / 6 / R / JD1 - Y1 ^ 7 / 336 / R / R / R / JD1 ^ 3 + Y1 ^ 11 / 42240 / R ^ 5 / JD1 ^ 5
+                X = Lp - Lp ^ 5 / 40 / R ^ 2 / Ls1 / Ls1 + Lp ^ 9 / 3456 / R ^ 4 / Ls1 ^ 4
+                Y = Lp ^ 3 / 6 / R / Ls1 - Lp ^ 7 / 336 / R / R / R / Ls1 ^ 3 + Lp ^ 11 / 42240 / R ^ 5 / Ls1 ^ 5
             Else
                 ' On the circular arc the tangent angle is (l − Ls)/R + Ls/2R. The point is offset
                 ' by q along the tangent and by p across it.
-                Nx2 = x3 + R * Math.Sin((Y1 - JD1) / R + JD1 / 2 / R)
-                Ny2 = A1 + R * (1 - Math.Cos((Y1 - JD1) / R + JD1 / 2 / R))
+                X = Q1 + R * Math.Sin((Lp - Ls1) / R + Ls1 / 2 / R)
+                Y = P1 + R * (1 - Math.Cos((Lp - Ls1) / R + Ls1 / 2 / R))
             End If
 
         Else
-            Y1 = YH + JD2 - X
-            If Y1 <= JD2 Then
-                Nx2 = Y1 - Y1 ^ 5 / 40 / R ^ 2 / JD2 / JD2 + Y1 ^ 9 / 3456 / R ^ 4 / JD2 ^ 4
-                Ny2 = Y1 ^ 3 / 6 / R / JD2 - Y1 ^ 7 / 336 / R / R / R / JD2 ^ 3 + Y1 ^ 11 / 42240 / R ^ 5 / JD2 ^ 5
+            Lp = YH + Ls2 - Li
+            If Lp <= Ls2 Then
+                X = Lp - Lp ^ 5 / 40 / R ^ 2 / Ls2 / Ls2 + Lp ^ 9 / 3456 / R ^ 4 / Ls2 ^ 4
+                Y = Lp ^ 3 / 6 / R / Ls2 - Lp ^ 7 / 336 / R / R / R / Ls2 ^ 3 + Lp ^ 11 / 42240 / R ^ 5 / Ls2 ^ 5
             Else
-                Nx2 = y3 + R * Math.Sin((Y1 - JD2) / R + JD2 / 2 / R)
-                Ny2 = A2 + R * (1 - Math.Cos((Y1 - JD2) / R + JD2 / 2 / R))
+                X = Q2 + R * Math.Sin((Lp - Ls2) / R + Ls2 / 2 / R)
+                Y = P2 + R * (1 - Math.Cos((Lp - Ls2) / R + Ls2 / 2 / R))
             End If
 
         End If
 
-        TextBox45.Text = Format(T, ".000")
-        TextBox46.Text = Format(TT1, ".000")
-        TextBox47.Text = Format(D, ".000")
+        TextBox45.Text = Format(T1, ".000")
+        TextBox46.Text = Format(T2, ".000")
+        TextBox47.Text = Format(E, ".000")
         TextBox48.Text = Format(L, ".000")
         TextBox49.Text = Format(ZH, ".000")
         TextBox50.Text = Format(HY, ".000")
         TextBox51.Text = Format(qZ, ".000")
         TextBox52.Text = Format(YH, ".000")
         TextBox53.Text = Format(HZ, ".000")
-        TextBox54.Text = Format(Nx2, ".000")
-        TextBox55.Text = Format(Ny2, ".000")
+        TextBox54.Text = Format(X, ".000")
+        TextBox55.Text = Format(Y, ".000")
     End Sub
 
     Private Sub JS3()
@@ -465,84 +463,82 @@ Public Class Form15
             Exit Sub
         End If
 
-        Dim Pjaa, Pja, JDA, JDB, ls, R As Double
+        Dim Pja, Pjb, ab, JD, ls, R As Double
 
-        Dim Hy, Hy2, Tjb, Tbj, Zh, Yh, yTTa As Double
+        Dim L, GQ, La, Lb, Zh, Yh, JDb As Double
 
-        Dim D1, D2, D3, D4, D5 As Double
+        Dim SignA, Du, Fen, Miao, SignB As Double
 
-        ' The first box feeds Pjaa and the second feeds Pja. JDA receives the spacing ab and JDB
-        ' receives the intersection chainage.
-        Pjaa = TextBox61.Text
-        Pja = TextBox62.Text
-        JDA = TextBox63.Text
+        Pja = TextBox61.Text
+        Pjb = TextBox62.Text
+        ab = TextBox63.Text
         ls = TextBox64.Text
-        JDB = TextBox65.Text
+        JD = TextBox65.Text
 
         ls = ls + 0.00000000001
-        D1 = Pjaa / Math.Abs(Pjaa)
-        Pjaa = Math.Abs(Pjaa)
-        D2 = System.Math.Floor(Pjaa)
-        D3 = System.Math.Floor(mFRAC(Pjaa) * 100)
-        D4 = (Pjaa - D2 - D3 / 100) * 10000
-
-        Pjaa = D2 + (D3 + D4 / 60) / 60
-
-        Pjaa = (Pjaa * Math.PI) / 180
-
-
-        D5 = Pja / Math.Abs(Pja)
+        SignA = Pja / Math.Abs(Pja)
         Pja = Math.Abs(Pja)
-        D2 = System.Math.Floor(Pja)
-        D3 = System.Math.Floor(mFRAC(Pja) * 100)
-        D4 = (Pja - D2 - D3 / 100) * 10000
+        Du = System.Math.Floor(Pja)
+        Fen = System.Math.Floor(mFRAC(Pja) * 100)
+        Miao = (Pja - Du - Fen / 100) * 10000
 
-        Pja = D2 + (D3 + D4 / 60) / 60
+        Pja = Du + (Fen + Miao / 60) / 60
 
         Pja = (Pja * Math.PI) / 180
 
-        Dim AB, F11, A12, Rab, Tbj1, Tjb1 As Double
-        AB = Pjaa + Pja
+
+        SignB = Pjb / Math.Abs(Pjb)
+        Pjb = Math.Abs(Pjb)
+        Du = System.Math.Floor(Pjb)
+        Fen = System.Math.Floor(mFRAC(Pjb) * 100)
+        Miao = (Pjb - Du - Fen / 100) * 10000
+
+        Pjb = Du + (Fen + Miao / 60) / 60
+
+        Pjb = (Pjb * Math.PI) / 180
+
+        Dim Pjab, A, B, C, T2, T1 As Double
+        Pjab = Pja + Pjb
         ' Each term (1 − cos θ)/sin θ equals tan(θ/2).
-        F11 = (1 - Math.Cos(Pjaa)) / Math.Sin(Pjaa) + (1 - Math.Cos(Pja)) / Math.Sin(Pja)
-        A12 = -JDA
-        Rab = (ls ^ 2 / 24) * ((1 / Math.Sin(Pjaa)) + (1 / Math.Sin(Pja)))
-        ' R is the larger root of F11·R² − ab·R + Rab = 0. That root makes Tjb1 + Tbj1 below add
+        A = (1 - Math.Cos(Pja)) / Math.Sin(Pja) + (1 - Math.Cos(Pjb)) / Math.Sin(Pjb)
+        B = -ab
+        C = (ls ^ 2 / 24) * ((1 / Math.Sin(Pja)) + (1 / Math.Sin(Pjb)))
+        ' R is the larger root of A·R² − ab·R + C = 0. That root makes T1 + T2 below add
         ' up exactly to the spacing ab. A negative discriminant gives NaN.
-        R = (JDA + Math.Sqrt(A12 ^ 2 - 4 * (F11) * Rab)) / 2 / F11
+        R = (ab + Math.Sqrt(B ^ 2 - 4 * (A) * C)) / 2 / A
 
-        Hy = AB * R + ls
+        L = Pjab * R + ls
 
-        Dim TT As Double
-        TT = ls / 2 + (R - (R + ls ^ 2 / 24 / R) * Math.Cos(Pjaa)) / Math.Sin(Pjaa)
-        Dim TT1 As Double
-        TT1 = ls / 2 + (R - (R + ls ^ 2 / 24 / R) * Math.Cos(Pja)) / Math.Sin(Pja)
+        Dim Ta As Double
+        Ta = ls / 2 + (R - (R + ls ^ 2 / 24 / R) * Math.Cos(Pja)) / Math.Sin(Pja)
+        Dim Tb As Double
+        Tb = ls / 2 + (R - (R + ls ^ 2 / 24 / R) * Math.Cos(Pjb)) / Math.Sin(Pjb)
 
         ' Each part is R·tan(θ/2) + p/sin θ. Both parts share one R and one spiral length ls.
-        Tjb1 = (R + ls ^ 2 / 24 / R - R * Math.Cos(Pjaa)) / Math.Sin(Pjaa)
-        Tbj1 = (R + ls ^ 2 / 24 / R - R * Math.Cos(Pja)) / Math.Sin(Pja)
+        T1 = (R + ls ^ 2 / 24 / R - R * Math.Cos(Pja)) / Math.Sin(Pja)
+        T2 = (R + ls ^ 2 / 24 / R - R * Math.Cos(Pjb)) / Math.Sin(Pjb)
 
-        Tjb = R * Pjaa + ls / 2
-        Tbj = R * Pja + ls / 2
+        La = R * Pja + ls / 2
+        Lb = R * Pjb + ls / 2
 
-        Zh = JDB - TT
-        Hy2 = Zh + Tjb
-        Yh = Zh + Tjb + Tbj - ls
-        yTTa = Hy2 + Tbj1
+        Zh = JD - Ta
+        GQ = Zh + La
+        Yh = Zh + La + Lb - ls
+        JDb = GQ + T2
 
         TextBox68.Text = Format(R, ".000")
 
-        TextBox69.Text = Format(TT, ".000")
-        TextBox70.Text = Format(TT1, ".000")
+        TextBox69.Text = Format(Ta, ".000")
+        TextBox70.Text = Format(Tb, ".000")
 
-        TextBox71.Text = Format(Tjb1, ".000")
-        TextBox72.Text = Format(Tbj1, ".000")
+        TextBox71.Text = Format(T1, ".000")
+        TextBox72.Text = Format(T2, ".000")
 
-        TextBox73.Text = Format(Hy, ".000")
+        TextBox73.Text = Format(L, ".000")
         TextBox74.Text = Format(Zh, ".000")
-        TextBox75.Text = Format(Hy2, ".000")
+        TextBox75.Text = Format(GQ, ".000")
         TextBox76.Text = Format(Yh, ".000")
-        TextBox77.Text = Format(yTTa, ".000")
+        TextBox77.Text = Format(JDb, ".000")
 
     End Sub
     Private Sub MenuItem3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem3.Click
