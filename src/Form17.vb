@@ -32,7 +32,6 @@ Public Class Form17
             Case 2
                 JS2()
         End Select
-        Dim i As Integer
     End Sub
 
     ''' <summary>
@@ -76,9 +75,6 @@ Public Class Form17
         End Select
 
 
-        Dim i As Integer
-
-
     End Sub
     Private Sub JS()
         ' Fields are checked in order and only the first non-numeric one is reported. Nothing is
@@ -96,7 +92,7 @@ Public Class Form17
         ElseIf Not IsNumeric(TextBox6.Text) Then
             MsgBox("i2 不是数值类型,请重新输入!", MsgBoxStyle.OKOnly, "错误")
         Else
-            Dim Li, JD, HD, r, i1, i2, di, YZD, JD1, HY, SZH, ZYD, HD1, dh, dd As Double
+            Dim Li, JD, HD, r, i1, i2, L, YZD, ZY, QZ, YZ, ZYD, HD1, E, T As Double
             Dim d_ii As Double
             Li = CDbl(TextBox1.Text)
             JD = CDbl(TextBox2.Text)
@@ -111,27 +107,27 @@ Public Class Form17
             If d_ii < 0 Then r = -r
             ' Worked numbers: JD 1000, HD 50, R 2000, i1 2 and i2 -1 give d_ii 0.03, T 30, E
             ' 0.225, L 60, start 970, end 1030, start level 49.4 and end level 49.7.
-            dd = 0.5 * r * d_ii
-            dh = Math.Abs(dd * dd / (2 * r))
-            di = r * d_ii
-            JD1 = JD - dd
-            HY = JD1 + 0.5 * di
-            SZH = JD1 + di
-            ZYD = HD - (JD - JD1) * i1 / 100
-            YZD = HD + (SZH - JD) * i2 / 100
+            T = 0.5 * r * d_ii
+            E = Math.Abs(T * T / (2 * r))
+            L = r * d_ii
+            ZY = JD - T
+            QZ = ZY + 0.5 * L
+            YZ = ZY + L
+            ZYD = HD - (JD - ZY) * i1 / 100
+            YZD = HD + (YZ - JD) * i2 / 100
             ' With the numbers above, Li 990 gives 49.4 + 0.4 - 0.1 = 49.7.
-            HD1 = ZYD + (Li - JD1) * i1 / 100 - (Li - JD1) * (Li - JD1) / (2 * r)
+            HD1 = ZYD + (Li - ZY) * i1 / 100 - (Li - ZY) * (Li - ZY) / (2 * r)
             ' Past the curve midpoint the level is measured back from the end point instead.
-            If Li > HY Then
-                HD1 = YZD + (Li - SZH) * i2 / 100 - (SZH - Li) * (SZH - Li) / (2 * r)
+            If Li > QZ Then
+                HD1 = YZD + (Li - YZ) * i2 / 100 - (YZ - Li) * (YZ - Li) / (2 * r)
             End If
             ' ".00" rounds to two places and drops the leading zero for values under 1.
             TextBox7.Text = Format(HD1, ".00")
-            TextBox8.Text = Format(JD1, ".00")
-            TextBox9.Text = Format(SZH, ".00")
-            TextBox10.Text = Format(dd, ".00")
-            TextBox11.Text = Format(dh, ".00")
-            TextBox12.Text = Format(di, ".00")
+            TextBox8.Text = Format(ZY, ".00")
+            TextBox9.Text = Format(YZ, ".00")
+            TextBox10.Text = Format(T, ".00")
+            TextBox11.Text = Format(E, ".00")
+            TextBox12.Text = Format(L, ".00")
             TextBox13.Text = Format(ZYD, ".00")
             TextBox14.Text = Format(YZD, ".00")
         End If
@@ -150,15 +146,15 @@ Public Class Form17
         ElseIf Not IsNumeric(TextBox20.Text) Then
             MsgBox("后坡i2 不是数值类型,请重新输入!", MsgBoxStyle.OKOnly, "错误")
         Else
-            Dim Ti, i1, i2, ii, R, E As Double
-            Ti = CDbl(TextBox18.Text)
+            Dim T, i1, i2, ii, R, E As Double
+            T = CDbl(TextBox18.Text)
             i1 = CDbl(TextBox19.Text)
             i2 = CDbl(TextBox20.Text)
             ii = Math.Abs(i1 - i2) / 100
             ' This is T = Rω/2 solved for R. T 30 with grades 2 and -1 gives R 2000 and E 0.225.
             ' Equal grades make ω zero, so R becomes infinity and E zero, with no error raised.
-            R = 2 * Ti / ii
-            E = Ti * Ti / (2 * R)
+            R = 2 * T / ii
+            E = T * T / (2 * R)
             TextBox21.Text = Format(R, ".00")
             TextBox22.Text = Format(E, ".00")
         End If
@@ -172,16 +168,16 @@ Public Class Form17
         ElseIf Not IsNumeric(TextBox28.Text) Then
             MsgBox("后坡i2 不是数值类型,请重新输入!", MsgBoxStyle.OKOnly, "错误")
         Else
-            Dim r, i1, i2, ii, R0, E As Double
+            Dim r, i1, i2, ii, T, E As Double
             r = CDbl(TextBox26.Text)
             i1 = CDbl(TextBox27.Text)
             i2 = CDbl(TextBox28.Text)
             ii = Math.Abs(i1 - i2) / 100
             ' Only the size of the grade change counts here, so crest and sag curves give the same
             ' T and E.
-            R0 = r * ii / 2
-            E = R0 * R0 / (2 * r)
-            TextBox29.Text = Format(R0, ".00")
+            T = r * ii / 2
+            E = T * T / (2 * r)
+            TextBox29.Text = Format(T, ".00")
             TextBox30.Text = Format(E, ".00")
         End If
     End Sub
