@@ -23,51 +23,53 @@ Public Class Form19
         Else
             Dim pja As Double
             Dim pjb As Double
-            Dim pjab As Double
-            Dim pjba As Double
+            Dim Ea As Double
+            Dim Eb As Double
             Dim ra As Double
 
-            Dim sign As Double '判断正负
-            Dim Rao2 As Double '输入方向符号
+            Dim SignA As Double '判断正负
+            Dim SignB As Double '输入方向符号
 
             Dim ab As Double
             Dim q As Double
             Dim tha As Double
-            Dim k As Double
+            Dim Ta As Double
+            Dim Tb As Double
+            Dim JD As Double
 
-            Dim ponitp1 As Double
-            Dim ponitp2 As Double
+            Dim Ya As Double
+            Dim Yb As Double
 
-            Dim pjao As Double
-            Dim u As Double
+            Dim Lyb As Double
+            Dim Lya As Double
             Dim d1 As Double
             Dim f1 As Double
             Dim m1 As Double
 
-            Dim tanuab As Double
+            Dim A As Double
 
-            Dim Q1 As Double
-            Dim q2 As Double
-            Dim l1 As Double '输入1
-            Dim l2 As Double '输入2
-            Dim d3 As Double
-            Dim f3 As Double
-            Dim m2 As Double
-            Dim m3 As Double
-            Dim zh2 As Double
-            Dim d4 As Double
-            Dim f4 As Double
+            Dim B As Double
+            Dim C As Double
+            Dim Ls1 As Double '输入1
+            Dim Ls2 As Double '输入2
+            Dim ZH1 As Double
+            Dim QZ1 As Double
+            Dim Rb As Double
+            Dim HZ1 As Double
+            Dim ZH2 As Double
+            Dim QZ2 As Double
+            Dim HZ2 As Double
 
             pja = TextBox1.Text
             pjb = TextBox2.Text
             ab = TextBox3.Text
             ra = TextBox4.Text
-            l1 = TextBox5.Text
-            l2 = TextBox6.Text
-            k = TextBox18.Text
+            Ls1 = TextBox5.Text
+            Ls2 = TextBox6.Text
+            JD = TextBox18.Text
 
             '方位角度分秒计算
-            sign = (pja) / Math.Abs(pja) '是否小于零
+            SignA = (pja) / Math.Abs(pja) '是否小于零
             pja = Math.Abs(pja) '取绝对值
             ' Input is packed as D.MMSS: 12.3456 gives d1=12, f1=34, m1=56, so 12+(34+56/60)/60 =
             ' 12.5822 degrees. Minutes and seconds must each stay below 60.
@@ -77,7 +79,7 @@ Public Class Form19
             pja = d1 + (f1 + m1 / 60) / 60
             pja = pja * Math.PI / 180 '转化为弧度
 
-            Rao2 = (pjb) / Math.Abs(pjb) '输入方向符号
+            SignB = (pjb) / Math.Abs(pjb) '输入方向符号
             pjb = Math.Abs(pjb)
             d1 = Int(pjb)
             f1 = Int(mFRAC(pjb) * 100)
@@ -85,57 +87,56 @@ Public Class Form19
             pjb = d1 + (f1 + m1 / 60) / 60
             pjb = pjb * Math.PI / 180
             '第一缓和曲线参数方程计算
-            tha = (ra + l1 ^ 2 / 24 / ra) * Math.Tan(pja / 2) + l1 / 2 - l1 ^ 3 / 240 / ra ^ 2
+            tha = (ra + Ls1 ^ 2 / 24 / ra) * Math.Tan(pja / 2) + Ls1 / 2 - Ls1 ^ 3 / 240 / ra ^ 2
             q = ab - tha
-            ' A zero Pjb makes tanuab zero, and m2 below divides by it.
-            tanuab = Math.Tan(pjb / 2)
-            Q1 = (l2 / 2 - q)
-            q2 = Math.Tan(pjb / 2) * l2 ^ 2 / 24
-            ' Positive root of tanuab*Rb^2 + Q1*Rb + q2 = 0, which makes the second tangent length
+            ' A zero Pjb makes A zero, and Rb below divides by it.
+            A = Math.Tan(pjb / 2)
+            B = (Ls2 / 2 - q)
+            C = Math.Tan(pjb / 2) * Ls2 ^ 2 / 24
+            ' Positive root of A*Rb^2 + B*Rb + C = 0, which makes the second tangent length
             ' equal q. A negative discriminant gives NaN instead of a radius.
-            m2 = (-Q1 + Math.Sqrt(Q1 * Q1 - 4 * tanuab * q2)) / 2 / tanuab   '回头缓和曲线起始点到圆心相切点的距离
+            Rb = (-B + Math.Sqrt(B * B - 4 * A * C)) / 2 / A   '回头缓和曲线起始点到圆心相切点的距离
 
-            ' ab is overwritten with the tangent length without the cubic term. This value is the
-            ' one shown as Ta and used for ZH1.
-            ab = (ra + l1 * l1 / 24 / ra) * Math.Tan(pja / 2) + l1 / 2
-            pjab = ((ra + l1 * l1 / 24 / ra) / Math.Cos(pja / 2) - ra) '到切线点的长度
+            ' Ta leaves out the cubic term that tha has. It is shown as Ta and used for ZH1.
+            Ta = (ra + Ls1 * Ls1 / 24 / ra) * Math.Tan(pja / 2) + Ls1 / 2
+            Ea = ((ra + Ls1 * Ls1 / 24 / ra) / Math.Cos(pja / 2) - ra) '到切线点的长度
             ' Circular arc between the two transitions. The total curve length adds both
             ' transitions to it.
-            u = pja * ra - l1
-            ponitp1 = (u + 2 * l1) '1分点切距
+            Lya = pja * ra - Ls1
+            Ya = (Lya + 2 * Ls1) '1分点切距
 
             '第二缓和曲线参数方程计算
-            tha = (m2 + l2 * l2 / 24 / m2) * Math.Tan(pjb / 2) + l2 / 2
-            pjba = (m2 + l2 * l2 / 24 / m2) / Math.Cos(pjb / 2) - m2
-            pjao = pjb * m2 - l2
-            ponitp2 = pjao + 2 * l2
+            Tb = (Rb + Ls2 * Ls2 / 24 / Rb) * Math.Tan(pjb / 2) + Ls2 / 2
+            Eb = (Rb + Ls2 * Ls2 / 24 / Rb) / Math.Cos(pjb / 2) - Rb
+            Lyb = pjb * Rb - Ls2
+            Yb = Lyb + 2 * Ls2
 
 
             '加桩计算
-            d3 = k - ab
-            f3 = d3 + l1 + u / 2
-            m3 = d3 + ponitp1
+            ZH1 = JD - Ta
+            QZ1 = ZH1 + Ls1 + Lya / 2
+            HZ1 = ZH1 + Ya
             ' The second curve starts at HZ1, so the two curves meet with no straight between
             ' them.
-            zh2 = m3
-            d4 = zh2 + l2 + pjao / 2
-            f4 = zh2 + ponitp2
+            ZH2 = HZ1
+            QZ2 = ZH2 + Ls2 + Lyb / 2
+            HZ2 = ZH2 + Yb
             '结果输出
-            TextBox7.Text = Format(m2, ".000")
-            TextBox8.Text = Format(ab, ".000")
-            TextBox9.Text = Format(tha, ".000")
-            TextBox10.Text = Format(pjab, ".000")
-            TextBox11.Text = Format(pjba, ".000")
-            TextBox12.Text = Format(u, ".000")
-            TextBox13.Text = Format(ponitp1, ".000")
-            TextBox14.Text = Format(pjao, ".000")
-            TextBox15.Text = Format(ponitp2, ".000")
-            TextBox21.Text = Format(d3, ".000")
-            TextBox20.Text = Format(f3, ".000")
-            TextBox19.Text = Format(m3, ".000")
-            TextBox24.Text = Format(zh2, ".000")
-            TextBox23.Text = Format(d4, ".000")
-            TextBox22.Text = Format(f4, ".000")
+            TextBox7.Text = Format(Rb, ".000")
+            TextBox8.Text = Format(Ta, ".000")
+            TextBox9.Text = Format(Tb, ".000")
+            TextBox10.Text = Format(Ea, ".000")
+            TextBox11.Text = Format(Eb, ".000")
+            TextBox12.Text = Format(Lya, ".000")
+            TextBox13.Text = Format(Ya, ".000")
+            TextBox14.Text = Format(Lyb, ".000")
+            TextBox15.Text = Format(Yb, ".000")
+            TextBox21.Text = Format(ZH1, ".000")
+            TextBox20.Text = Format(QZ1, ".000")
+            TextBox19.Text = Format(HZ1, ".000")
+            TextBox24.Text = Format(ZH2, ".000")
+            TextBox23.Text = Format(QZ2, ".000")
+            TextBox22.Text = Format(HZ2, ".000")
 
         End If
 
