@@ -58,38 +58,38 @@ Public Class Form23
         ElseIf Not IsNumeric(TextBox2.Text) Then
             MsgBox("外距E 不是数值类型,请重新输入!", 0, "错误")
         Else
-            Dim Du, LZZE, Fen, LY, LS, QXR, Miao As Double
-            Dim L1, R1, T As Double
-            L1 = TextBox1.Text     '凸
-            LZZE = TextBox2.Text
+            Dim Du, E, Fen, LY, LS, L, Miao As Double
+            Dim Pja, R, T As Double
+            Pja = TextBox1.Text     '凸
+            E = TextBox2.Text
             ' Pja is typed as degrees.minutesseconds, e.g. 30.1530 gives Du 30, Fen 15, Miao 30,
-            ' so L1 = 30 + (15 + 30/60)/60 = 30.2583 degrees. The 0.00000001 keeps a whole-minute
+            ' so Pja = 30 + (15 + 30/60)/60 = 30.2583 degrees. The 0.00000001 keeps a whole-minute
             ' angle such as 30.15 (stored just below) at 15 minutes.
-            Du = Fix(L1)
-            Fen = Fix((L1 - Du) * 100 + 0.00000001)
-            Miao = (L1 - Du - Fen / 100) * 10000
-            L1 = Du + (Fen + Miao / 60) / 60
-            L1 = (L1 / 180) * Math.PI
+            Du = Fix(Pja)
+            Fen = Fix((Pja - Du) * 100 + 0.00000001)
+            Miao = (Pja - Du - Fen / 100) * 10000
+            Pja = Du + (Fen + Miao / 60) / 60
+            Pja = (Pja / 180) * Math.PI
 
             ' With LS = R·α, E = (R + LS²/24R)/cos(α/2) − R reduces to R·((1 + α²/24)/cos(α/2) −
             ' 1), so R is E over that factor. A zero deflection makes the factor zero and the
             ' outputs not finite.
-            R1 = LZZE / (((1 + L1 ^ 2 / 24) / (Math.Cos(L1 / 2))) - 1)
-            ' LS is the whole deflection times R, so QXR below is always zero and LY is twice LS.
-            LS = R1 * L1
-            T = (R1 + LS * LS / 24 / R1) * Math.Tan(L1 / 2) + LS / 2 - LS ^ 3 / 240 / R1 ^ 2
-            ' E is recomputed from R1 and overwrites the input, so the shown value should match
+            R = E / (((1 + Pja ^ 2 / 24) / (Math.Cos(Pja / 2))) - 1)
+            ' LS is the whole deflection times R, so L below is always zero and LY is twice LS.
+            LS = R * Pja
+            T = (R + LS * LS / 24 / R) * Math.Tan(Pja / 2) + LS / 2 - LS ^ 3 / 240 / R ^ 2
+            ' E is recomputed from R and overwrites the input, so the shown value should match
             ' the typed one up to rounding.
-            LZZE = (R1 + LS * LS / 24 / R1) / Math.Cos(L1 / 2) - R1
-            QXR = L1 * R1 - LS
-            LY = QXR + 2 * LS
+            E = (R + LS * LS / 24 / R) / Math.Cos(Pja / 2) - R
+            L = Pja * R - LS
+            LY = L + 2 * LS
             ' ".000" gives three decimals and no leading zero, so 0.5 shows as .500.
-            TextBox3.Text = Format(R1, ".000") '半径
+            TextBox3.Text = Format(R, ".000") '半径
             TextBox4.Text = Format(T, ".000") '切线长
             TextBox5.Text = Format(LS, ".000") '缓和曲线长
-            TextBox6.Text = Format(LZZE, ".000") '外距
+            TextBox6.Text = Format(E, ".000") '外距
             TextBox7.Text = Format(LY, ".000") '总长
-            TextBox8.Text = Format(QXR, ".000") '圆曲线长
+            TextBox8.Text = Format(L, ".000") '圆曲线长
         End If
 
 
@@ -105,30 +105,30 @@ Public Class Form23
         ElseIf Not IsNumeric(TextBox10.Text) Then
             MsgBox("切线T 不是数值类型,请重新输入!", 0, "错误")
         Else
-            Dim Du, LZZE, Fen, LY, LS, QXR, Miao As Double
-            Dim L1, R1, JPZ As Double
-            L1 = TextBox9.Text     '凸
-            JPZ = TextBox10.Text
-            Du = Fix(L1)
-            Fen = Fix((L1 - Du) * 100 + 0.00000001)
-            Miao = (L1 - Du - Fen / 100) * 10000
-            L1 = Du + (Fen + Miao / 60) / 60
-            L1 = (L1 / 180) * Math.PI
+            Dim Du, E, Fen, LY, LS, L, Miao As Double
+            Dim Pja, R, T As Double
+            Pja = TextBox9.Text     '凸
+            T = TextBox10.Text
+            Du = Fix(Pja)
+            Fen = Fix((Pja - Du) * 100 + 0.00000001)
+            Miao = (Pja - Du - Fen / 100) * 10000
+            Pja = Du + (Fen + Miao / 60) / 60
+            Pja = (Pja / 180) * Math.PI
             ' With LS = R·α the tangent formula becomes R·((1 + α²/24)·tan(α/2) + α/2 − α³/240),
             ' so R is T over that factor.
-            R1 = JPZ / ((1 + L1 ^ 2 / 24) * Math.Tan(L1 / 2) + L1 / 2 - L1 ^ 3 / 240)
-            LS = L1 * R1
-            ' T is recomputed from R1 and overwrites the input.
-            JPZ = (R1 + LS * LS / 24 / R1) * Math.Tan(L1 / 2) + LS / 2 - LS ^ 3 / 240 / R1 ^ 2
-            LZZE = (R1 + LS * LS / 24 / R1) / Math.Cos(L1 / 2) - R1
-            QXR = L1 * R1 - LS
-            LY = QXR + 2 * LS
-            TextBox11.Text = Format(R1, ".000") '半径
-            TextBox12.Text = Format(JPZ, ".000") '切线长
+            R = T / ((1 + Pja ^ 2 / 24) * Math.Tan(Pja / 2) + Pja / 2 - Pja ^ 3 / 240)
+            LS = Pja * R
+            ' T is recomputed from R and overwrites the input.
+            T = (R + LS * LS / 24 / R) * Math.Tan(Pja / 2) + LS / 2 - LS ^ 3 / 240 / R ^ 2
+            E = (R + LS * LS / 24 / R) / Math.Cos(Pja / 2) - R
+            L = Pja * R - LS
+            LY = L + 2 * LS
+            TextBox11.Text = Format(R, ".000") '半径
+            TextBox12.Text = Format(T, ".000") '切线长
             TextBox13.Text = Format(LS, ".000") '缓和曲线长
-            TextBox14.Text = Format(LZZE, ".000") '外距
+            TextBox14.Text = Format(E, ".000") '外距
             TextBox15.Text = Format(LY, ".000") '总长
-            TextBox16.Text = Format(QXR, ".000") '圆曲线长
+            TextBox16.Text = Format(L, ".000") '圆曲线长
         End If
 
     End Sub
