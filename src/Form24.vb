@@ -7,12 +7,12 @@ Public Class Form24
     End Sub
 
     Private Sub JS()
-        Dim Pja, Pjb, AB, Ra, Ls1, Ls2, JD, H1, X As Double
-        Dim TA1, TB1, TB, zj As Double
+        Dim Pja, Pjb, AB, Ra, Ls1, Ls2, JD, DP, Rb As Double
+        Dim T1, Ta, Tb, L As Double
         Dim ZH, HY, YHA, GQ, YHB, YH, HZ As Double
-        Dim L1, L2, X01, A1, B1, C1, a As Single
-        Dim LA, LB, YY, YB, TB2, W, R1, R2 As Single
-        Dim Yh1, Yh2, Lc As Single
+        Dim SignA, SignB, Du, Fen, Miao, B1, C1, a As Single
+        Dim Pa, Pb, Qa, Qb, TB2, W, RF, LF As Single
+        Dim Lya, Lyb, Lc As Single
         ' The inputs are checked in order, and only the first non-numeric one is reported.
         If IsNumeric(TextBox1.Text) = False Then
             MsgBox("Pja不是数值类型,请重新输入!", , "错误")
@@ -42,108 +42,108 @@ Public Class Form24
                                     Ls1 = TextBox5.Text
                                     Ls2 = TextBox6.Text
                                     JD = TextBox18.Text
-                                    ' The sign of the angle goes into L1 and the rest of the work
+                                    ' The sign of the angle goes into SignA and the rest of the work
                                     ' uses its magnitude. A zero angle gives 0/0 here, which is
                                     ' NaN for Double.
-                                    L1 = Pja / Math.Abs(Pja)
+                                    SignA = Pja / Math.Abs(Pja)
                                     Pja = Math.Abs(Pja)
                                     ' Angles are typed as degrees.minutes-seconds. For example,
                                     ' 30.1520 splits into 30, 15 and 20, which gives 30 + (15 +
                                     ' 20/60)/60 ≈ 30.2556 degrees.
-                                    X01 = Math.Floor(Pja)
-                                    A1 = Math.Floor(mFRAC(Pja) * 100)
-                                    B1 = (Pja - X01 - A1 / 100) * 10000
-                                    Pja = X01 + ((A1 + B1 / 60) / 60)
+                                    Du = Math.Floor(Pja)
+                                    Fen = Math.Floor(mFRAC(Pja) * 100)
+                                    Miao = (Pja - Du - Fen / 100) * 10000
+                                    Pja = Du + ((Fen + Miao / 60) / 60)
                                     Pja = Pja * Math.PI / 180
-                                    L2 = Pjb / Math.Abs(Pjb)
+                                    SignB = Pjb / Math.Abs(Pjb)
                                     Pjb = Math.Abs(Pjb)
-                                    X01 = Math.Floor(Pjb)
-                                    A1 = Math.Floor(mFRAC(Pjb) * 100)
-                                    B1 = (Pjb - X01 - A1 / 100) * 10000
-                                    Pjb = X01 + ((A1 + B1 / 60) / 60)
+                                    Du = Math.Floor(Pjb)
+                                    Fen = Math.Floor(mFRAC(Pjb) * 100)
+                                    Miao = (Pjb - Du - Fen / 100) * 10000
+                                    Pjb = Du + ((Fen + Miao / 60) / 60)
                                     Pjb = Pjb * Math.PI / 180
-                                    H1 = 0
+                                    DP = 0
                                     ' This is the arc left on the first circle after half the
                                     ' transition. If it is negative, the run stops at the message and
                                     ' the Ls2 box stays disabled until Ls1 fits or the form is cleared.
-                                    Yh1 = Ra * Pja - Ls1 / 2
-                                    If Yh1 < 0 Then
+                                    Lya = Ra * Pja - Ls1 / 2
+                                    If Lya < 0 Then
                                         TextBox6.Enabled = False
                                         MsgBox("前缓和曲线过长,重新输入")
                                         Exit Sub
                                     Else
                                         TextBox6.Enabled = True
-                                        ' LA is the shift of the first circle caused by the
-                                        ' transition, and YY is the extra tangent length the
+                                        ' Pa is the shift of the first circle caused by the
+                                        ' transition, and Qa is the extra tangent length the
                                         ' transition adds.
-                                        LA = Ls1 ^ 2 / 24 / Ra
-                                        YY = Ls1 / 2 - Ls1 ^ 3 / 240 / Ra ^ 2
-                                        TA1 = (Ra + LA) * Math.Tan(Pja / 2)
-                                        TB1 = TA1 + YY
-                                        TB2 = AB - TA1 - H1 / Math.Tan(Pjb)
+                                        Pa = Ls1 ^ 2 / 24 / Ra
+                                        Qa = Ls1 / 2 - Ls1 ^ 3 / 240 / Ra ^ 2
+                                        T1 = (Ra + Pa) * Math.Tan(Pja / 2)
+                                        Ta = T1 + Qa
+                                        TB2 = AB - T1 - DP / Math.Tan(Pjb)
                                         a = 1
-                                        ' This solves (X + Ls2²/(24X))·tan(Pjb/2) = TB2 for the
-                                        ' second radius X. Rearranged, it becomes X² −
-                                        ' (TB2/tan(Pjb/2))·X + Ls2²/24 = 0.
+                                        ' This solves (Rb + Ls2²/(24Rb))·tan(Pjb/2) = TB2 for the
+                                        ' second radius Rb. Rearranged, it becomes Rb² −
+                                        ' (TB2/tan(Pjb/2))·Rb + Ls2²/24 = 0.
                                         B1 = -TB2 / Math.Tan(Pjb / 2)
                                         C1 = Ls2 ^ 2 / 24
-                                        QG(X, a, B1, C1)
-                                        ' QG returns 0 when the quadratic has no real root, so X =
+                                        QG(Rb, a, B1, C1)
+                                        ' QG returns 0 when the quadratic has no real root, so Rb =
                                         ' 0 means no second radius fits.
-                                        If X = 0 Then
+                                        If Rb = 0 Then
                                             MsgBox("后缓和曲线太长,重新输入")
                                             TextBox6.Enabled = True
                                             TextBox5.Enabled = True
                                             Exit Sub
                                         End If
                                     End If
-                                    If X > 0 Then
-                                        LB = Ls2 ^ 2 / 24 / X
-                                        YB = Ls2 / 2 - Ls2 ^ 3 / 240 / X ^ 2
-                                        TB2 = (X + LB) * Math.Tan(Pjb / 2)
-                                        TB = TB2 + YB - H1 / Math.Sin(Pjb)
-                                        W = LB - LA - H1
-                                        ' R1 is Ra·X/|Ra − X|. Equal radii make the divisor zero.
-                                        R1 = Ra * X / Math.Abs(Ra - X)
+                                    If Rb > 0 Then
+                                        Pb = Ls2 ^ 2 / 24 / Rb
+                                        Qb = Ls2 / 2 - Ls2 ^ 3 / 240 / Rb ^ 2
+                                        TB2 = (Rb + Pb) * Math.Tan(Pjb / 2)
+                                        Tb = TB2 + Qb - DP / Math.Sin(Pjb)
+                                        W = Pb - Pa - DP
+                                        ' RF is Ra·Rb/|Ra − Rb|. Equal radii make the divisor zero.
+                                        RF = Ra * Rb / Math.Abs(Ra - Rb)
                                         ' The connecting transition length comes from the shift
-                                        ' difference, using L = √(24·R·shift). For example, R1 =
+                                        ' difference, using L = √(24·R·shift). For example, RF =
                                         ' 600 and W = 0.5 give √7200 ≈ 84.85.
-                                        R2 = Math.Sqrt(24 * R1 * Math.Abs(W))
+                                        LF = Math.Sqrt(24 * RF * Math.Abs(W))
                                         ' Half of the connecting transition is taken from each
                                         ' circle's arc.
-                                        Yh1 = Ra * Pja - Ls1 / 2 - R2 / 2
-                                        Yh2 = X * Pjb - Ls2 / 2 - R2 / 2
+                                        Lya = Ra * Pja - Ls1 / 2 - LF / 2
+                                        Lyb = Rb * Pjb - Ls2 / 2 - LF / 2
                                     End If
-                                    If Yh1 > 0 And Yh2 > 0 Then
-                                        zj = Ls1 + Yh1 + R2 + Yh2 + Ls2     '卵型曲线中插圆半径已知时卵型曲线总长
+                                    If Lya > 0 And Lyb > 0 Then
+                                        L = Ls1 + Lya + LF + Lyb + Ls2     '卵型曲线中插圆半径已知时卵型曲线总长
                                     Else
                                         ' When an arc is not positive, this takes the longest
                                         ' connecting transition the shorter arc allows, minus
-                                        ' 0.01. H1 then reports the shift that would fit it. In
-                                        ' this case zj is left at 0.
-                                        Lc = R2 + 2 * Yh1 - 0.01
-                                        If Yh2 < Yh1 Then Lc = R2 + 2 * Yh2 - 0.01
-                                        W = Lc ^ 2 / 24 / R1
-                                        H1 = LB - LA - W * Math.Sign(LB - LA)
+                                        ' 0.01. DP then reports the shift that would fit it. In
+                                        ' this case L is left at 0.
+                                        Lc = LF + 2 * Lya - 0.01
+                                        If Lyb < Lya Then Lc = LF + 2 * Lyb - 0.01
+                                        W = Lc ^ 2 / 24 / RF
+                                        DP = Pb - Pa - W * Math.Sign(Pb - Pa)
                                     End If
                                     ' Each later chainage builds on the previous one, so the order
                                     ' of these lines matters.
-                                    ZH = JD - TB1  '主直线上的各点距
+                                    ZH = JD - Ta  '主直线上的各点距
                                     HY = ZH + Ls1
-                                    YHA = HY + Yh1
+                                    YHA = HY + Lya
                                     ' GQ is the midpoint of the connecting transition.
-                                    GQ = HY + Yh1 + R2 / 2
-                                    YHB = HY + Yh1 + R2
-                                    YH = HY + Yh1 + R2 + Yh2
+                                    GQ = HY + Lya + LF / 2
+                                    YHB = HY + Lya + LF
+                                    YH = HY + Lya + LF + Lyb
                                     HZ = YH + Ls2
-                                    TextBox7.Text = Format(X, ".000")
-                                    TextBox8.Text = Format(TB1, ".000")
-                                    TextBox9.Text = Format(TB, ".000")
-                                    TextBox10.Text = Format(TA1, ".000")
-                                    TextBox11.Text = Format(Yh1, ".000")
-                                    TextBox12.Text = Format(Yh2, ".000")
-                                    TextBox13.Text = Format(zj, ".000")
-                                    TextBox14.Text = Format(H1, ".000")
+                                    TextBox7.Text = Format(Rb, ".000")
+                                    TextBox8.Text = Format(Ta, ".000")
+                                    TextBox9.Text = Format(Tb, ".000")
+                                    TextBox10.Text = Format(T1, ".000")
+                                    TextBox11.Text = Format(Lya, ".000")
+                                    TextBox12.Text = Format(Lyb, ".000")
+                                    TextBox13.Text = Format(L, ".000")
+                                    TextBox14.Text = Format(DP, ".000")
                                     TextBox15.Text = Format(ZH, ".000")
                                     TextBox21.Text = Format(HY, ".000")
                                     TextBox20.Text = Format(YHA, ".000")
@@ -151,7 +151,7 @@ Public Class Form24
                                     TextBox24.Text = Format(YHB, ".000")
                                     TextBox23.Text = Format(YH, ".000")
                                     TextBox22.Text = Format(HZ, ".000")
-                                    TextBox25.Text = Format(R2, ".000")
+                                    TextBox25.Text = Format(LF, ".000")
                                 End If
                             End If
                         End If
