@@ -197,7 +197,7 @@ Public Class Form11
         Me.Close()
     End Sub
 
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Form11_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         TextBox1.Focus()
     End Sub
 
@@ -214,19 +214,19 @@ Public Class Form11
 
     End Sub
 
-    Private Sub Label9_ParentChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label7.ParentChanged
+    Private Sub Label7_ParentChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label7.ParentChanged
 
     End Sub
 
-    Private Sub TextBox16_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox18.TextChanged
+    Private Sub TextBox18_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox18.TextChanged
 
     End Sub
 
-    Private Sub Label3_ParentChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label4.ParentChanged
+    Private Sub Label4_ParentChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label4.ParentChanged
 
     End Sub
 
-    Private Sub Label15_ParentChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label16.ParentChanged
+    Private Sub Label16_ParentChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label16.ParentChanged
 
     End Sub
 

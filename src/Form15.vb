@@ -10,7 +10,7 @@ Public Class Form15
 
     Dim mIndex As Integer
 
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Form15_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         mIndex = 0
     End Sub
     Private Sub MenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem1.Click
@@ -567,7 +567,7 @@ Public Class Form15
 
     End Sub
 
-    Private Sub Label45_ParentChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label77.ParentChanged
+    Private Sub Label77_ParentChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label77.ParentChanged
 
     End Sub
 

@@ -10,7 +10,7 @@ Public Class Form23
 
     Private mIndex As Integer
 
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Form23_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         mIndex = 0
     End Sub
 
