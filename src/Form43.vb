@@ -19,7 +19,7 @@ Public Class Form43
 
     Private mIndex As Integer
 
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Form43_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         mIndex = 0
 
 
@@ -134,7 +134,7 @@ Public Class Form43
     End Sub
 
     Private Sub JS1()
-        Dim x1, y1, x2, y2, S, S1, S2, xp, yp, ABCD, A, B, C, F As Double
+        Dim x1, y1, x2, y2, S, S1, S2, xp, yp, Alpha, A, B, C, F As Double
 
         If Not IsNumeric(TextBox9.Text) Then
             MsgBox("X1 不是数值类型,请重新输入!", , "错误")
@@ -179,10 +179,10 @@ Public Class Form43
                                 ' the line to P. If the three distances cannot form a triangle,
                                 ' Acos returns NaN.
                                 A = (S ^ 2 + S1 ^ 2 - S2 ^ 2) / (2 * S * S1)
-                                ABCD = Acos(A) * 180 / PI
+                                Alpha = Acos(A) * 180 / PI
                                 ' Subtracting the angle takes the solution on the left of the
                                 ' direction from point 1 to point 2.
-                                F = C - ABCD
+                                F = C - Alpha
                                 A = (F / 180) * PI
                                 xp = x1 + (S1) * Cos(A)
                                 yp = y1 + (S1) * Sin(A)
