@@ -202,8 +202,8 @@ Public Class Form11
     End Sub
 
     Private Sub MenuItem6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem6.Click
-        Dim aaa As New Form6
-        aaa.Show()
+        Dim f As New Form6
+        f.Show()
     End Sub
 
     Private Sub TextBox1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox1.TextChanged

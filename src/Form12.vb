@@ -124,8 +124,8 @@ Public Class Form12
     End Sub
 
     Private Sub MenuItem6_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuItem6.Click
-        Dim b As New Form7
-        b.Show()
+        Dim f As New Form7
+        f.Show()
     End Sub
 
     Private Sub TextBox1_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox1.TextChanged

@@ -148,8 +148,8 @@ Partial Public Class Form13
     End Sub
 
     Private Sub MenuItem6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem6.Click
-        Dim rmk As New Form8
-        rmk.Show()
+        Dim f As New Form8
+        f.Show()
 
     End Sub
 

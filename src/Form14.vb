@@ -129,8 +129,8 @@ Public Class Form14
     End Sub
 
     Private Sub MenuItem6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem6.Click
-        Dim Form2 As New Form9
-        Form2.Show()
+        Dim f As New Form9
+        f.Show()
     End Sub
 
     Private Sub TextBox1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox1.TextChanged
