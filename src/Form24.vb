@@ -171,16 +171,16 @@ Public Class Form24
     End Function
 
     ''' <summary>
-    ''' This does the same degrees.minutes-seconds conversion using Fix. gfd and fenj are Short, so
+    ''' This does the same degrees.minutes-seconds conversion using Fix. du and fen are Short, so
     ''' their range is limited.
     ''' </summary>
     Private Sub jdzh(ByRef DMS As Double, ByRef Rad As Double)  '  角度转换成弧度
-        Dim gfd, fenj As Short
+        Dim du, fen As Short
         Dim miao As Double
-        gfd = Fix(DMS)
-        fenj = Fix(100 * (DMS - Fix(DMS)))
-        miao = (DMS - gfd - fenj / 100) * 10000
-        Rad = (gfd + fenj / 60 + miao / 3600) / 180 * Math.PI
+        du = Fix(DMS)
+        fen = Fix(100 * (DMS - Fix(DMS)))
+        miao = (DMS - du - fen / 100) * 10000
+        Rad = (du + fen / 60 + miao / 3600) / 180 * Math.PI
     End Sub
 
     ''' <summary>
