@@ -140,8 +140,6 @@ Public Class Form15
         Ls = TextBox3.Text
         JD = TextBox4.Text
 
-
-
         ' 将偏角转化为弧度
         Pja_D = System.Math.Floor(Pja)
         ' Pja is entered as D.MMSS. For 30.1530: D = 30, F = 15, M = (30.1530 − 30 − 0.15)·10000 =
